@@ -1,0 +1,57 @@
+Partial Class work
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Gb_cEc As GroupBox
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents no_filter_bt As Button
+    Friend WithEvents chk_nn_diete As CheckBox
+    Friend WithEvents RB_altri As RadioButton
+    Friend WithEvents RB_cane As RadioButton
+    Friend WithEvents RB_gatti As RadioButton
+    Friend WithEvents cerca As Label
+    Friend WithEvents TB_cerca As TextBox
+    Friend WithEvents GB_nuova_dieta As GroupBox
+    Friend WithEvents flow_settimana As FlowLayoutPanel
+    Friend WithEvents BT_report_ani As Button
+    Friend WithEvents TX_nome_dieta As TextBox
+    Friend WithEvents Label120 As Label
+    Friend WithEvents Label113 As Label
+    Friend WithEvents b_nutrienti As Button
+    Friend WithEvents GB_nuova_dieta_opzioni As GroupBox
+    Friend WithEvents BT_back As Button
+    Friend WithEvents proc_dieta_B As Button
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents gb_nuovo As GroupBox
+    Friend WithEvents tornanosave_cl_b As Button
+    Friend WithEvents BT_salva_cl_e_dieta As Button
+    Friend WithEvents esci_cl_b As Button
+    Friend WithEvents salva_cl_b As Button
+    Friend WithEvents importa_cl_b As Button
+    Friend WithEvents tb_insert As TabControl
+    Friend WithEvents tb_cl1 As TabPage
+    Friend WithEvents Label154 As Label
+    Friend WithEvents tel_cl_tbx As TextBox
+    Friend WithEvents cognome_cl_tbx As TextBox
+    Friend WithEvents cons_cl_tbx As TextBox
+    Friend WithEvents mail_cl_tbx As TextBox
+    Friend WithEvents ind_cl_tbx As TextBox
+    Friend WithEvents nome_cl_tbx As TextBox
+    Friend WithEvents no_cl_rb As RadioButton
+    Friend WithEvents Label153 As Label
+    Friend WithEvents si_cl_rb As RadioButton
+    Friend WithEvents Label151 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents tb_ani1 As TabPage
+    Friend WithEvents Label43 As Label
+    Friend WithEvents specie_ani_tb As TextBox
+    Friend WithEvents specie_ani_CB As ComboBox
+    Friend WithEvents note_ani_vis_bt As Button
+    Friend WithEvents a_d_old_tbx As TextBox
+    Friend WithEvents a_d12_tbx As TextBox
+    Friend WithEvents t_all_tbx As TextBox
+    Friend WithEvents dermo_old_tbx As TextBox
+    Friend WithEvents tbx_dermo12 As TextBox
+End Class
