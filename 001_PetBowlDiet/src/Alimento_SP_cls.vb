@@ -14,6 +14,7 @@ Public Class Alimento_SP_cls : Inherits Panel
     Public WithEvents lista_c As New ComboBox
     Public WithEvents lista_a As New ComboBox
     Public WithEvents peso As New TextBox
+    Public alimento_menu As New ContextMenuStrip
 
     Public peso_cor As Boolean = True
     Public al_completo As Boolean = True

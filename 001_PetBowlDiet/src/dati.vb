@@ -61,6 +61,9 @@ Module dati
         'Timer di cottura, default minuti
         p_cuc = 15
 
+        'Identificativo di questa macchina (32 caratteri) per la registrazione
+        global_prodID = BitConverter.ToString(System.Security.Cryptography.MD5.Create().ComputeHash(System.Text.Encoding.UTF8.GetBytes(Environment.MachineName))).Replace("-", "")
+
     End Sub
 
     '--------------------------------------------------

@@ -1,3 +1,4 @@
+Imports PetBowlDiet.Orecchio
 Partial Public Class work
     Inherits System.Windows.Forms.Form
 
