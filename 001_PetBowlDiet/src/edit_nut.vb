@@ -24,6 +24,8 @@ Partial Public Class edit_nut
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
         Try
             BindingNavigator1.BindingSource.AddNew()
+            ' The new row is the grid's last; Mono leaves the current row where it was.
+            nut_DG.CurrentCell = nut_DG.Rows(nut_DG.Rows.Count - 1).Cells(2)
             nut_DG.CurrentRow.Cells(1).Value = True
             nut_DG.CurrentCell = nut_DG.CurrentRow.Cells(2)
             For i = 2 To nut_DG.Columns.Count - 1
@@ -94,14 +96,14 @@ Partial Public Class edit_nut
     End Sub
 
     Public Sub compila_campo_cat()
-        'Categoria di ogni riga dalla sua lettera; righe non editabili finché non si spunta "Dato editabile"
+        'Categoria di ogni riga dalla sua lettera; editabili (spunta "Dato editabile") solo le righe con modifiche non salvate
         If cat.Items.Count = 0 Then cat.Items.AddRange(tipologie_A)
         For Each riga As DataGridViewRow In nut_DG.Rows
             Dim j As Integer = Array.IndexOf(indice_t_a, UCase(riga.Cells(4).Value & ""))
             If j > -1 Then riga.Cells(3).Value = tipologie_A(j)
-            riga.Cells(1).Value = False
+            riga.Cells(1).Value = TypeOf riga.DataBoundItem Is DataRowView AndAlso riga.DataBoundItem.Row.RowState <> DataRowState.Unchanged
             For i = 2 To nut_DG.Columns.Count - 1
-                riga.Cells(i).ReadOnly = True
+                riga.Cells(i).ReadOnly = Not riga.Cells(1).Value
             Next
         Next
     End Sub
@@ -120,7 +122,7 @@ Partial Public Class edit_nut
             Next
         ElseIf e.ColumnIndex = 3 Then
             Dim j As Integer = Array.IndexOf(tipologie_A, riga.Cells(3).Value)
-            If j > -1 AndAlso riga.Cells(4).Value & "" <> indice_t_a(j) Then riga.Cells(4).Value = indice_t_a(j)
+            If j > -1 AndAlso UCase(riga.Cells(4).Value & "") <> indice_t_a(j) Then riga.Cells(4).Value = indice_t_a(j)
         End If
         If riga.Cells(1).Value = True Then Verifica_errori_cella(e.RowIndex)
     End Sub
@@ -150,9 +152,12 @@ Partial Public Class edit_nut
     Private Sub SalvaToolStripButton_Click(sender As Object, e As EventArgs) Handles SalvaToolStripButton.Click
         nut_DG.EndEdit()
         TabalimentiBindingSource.EndEdit()
+        'Ricrea le righe della griglia: confermata la riga nuova, Mono ne aggiunge una vuota
+        TabalimentiBindingSource.ResetBindings(False)
+        compila_campo_cat()
         Dim errori As Integer = 0
         For Each riga As DataGridViewRow In nut_DG.Rows
-            If riga.DataBoundItem.Row.RowState <> DataRowState.Unchanged AndAlso Not Verifica_errori_cella(riga.Index) Then errori += 1
+            If riga.Cells(1).Value = True AndAlso Not Verifica_errori_cella(riga.Index) Then errori += 1
         Next
         If errori > 0 Then
             MessageBox.Show("Correggere i valori errati prima di continuare.", "Errore - Dati errati", MessageBoxButtons.OK, MessageBoxIcon.Error)
