@@ -289,8 +289,8 @@ Partial Public Class work
                 ' After the row is deleted, the following rows move down one index. Unsaved rows
                 ' carry -100 minus their index, so adding 1 keeps that pairing, e.g. -103 at index
                 ' 3 becomes -102 at index 2. Button names move down one slot too, and the last
-                ' button is removed below.
-                tab_dati_temp_animali(j).Item("id_ani") = tab_dati_temp_animali(j).Item("id_ani") + 1
+                ' button is removed below. Saved rows keep their database id.
+                If tab_dati_temp_animali(j).Item("id_ani") < 0 Then tab_dati_temp_animali(j).Item("id_ani") = tab_dati_temp_animali(j).Item("id_ani") + 1
                 '''trasferisce il nome animale dal pulsante animale successivo a quello corrente
                 pum(j).nome = pum(j + 1).nome
                 '''trasferisce il testo da visualizzare sul pulsante animale successivo a quello corrente
