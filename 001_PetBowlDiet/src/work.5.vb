@@ -71,7 +71,7 @@ Partial Public Class work
                     rer_m *= 0.7
                 Case "Attività media / può uscire"
                     rer_m *= 1
-                Case "Molto attivo / vive libero"
+                Case "Molto attivo /vive libero"
                     rer_m *= 1.2
                 Case "Sportivo"
                     rer_m *= 2
@@ -159,9 +159,9 @@ Partial Public Class work
             Select Case Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).atfis_ani
                 Case "Inattività / vive in appartamento"
                     rer_m *= 0.7
-                Case "Attività Media / può uscire"
+                Case "Attività media / può uscire"
                     rer_m *= 1
-                Case "Molto attivo / vive libero"
+                Case "Molto attivo /vive libero"
                     rer_m *= 1.2
                 Case "Sportivo"
                     rer_m *= 2
