@@ -153,7 +153,12 @@ Public Class Home
     Private Sub Btn_Help_Click(sender As Object, e As EventArgs) Handles Btn_Help.Click
         ' The relative path is resolved against the current working directory and opened with the
         ' associated application.
-        System.Diagnostics.Process.Start("manuale_PBD.pdf")
+        Try
+            System.Diagnostics.Process.Start("manuale_PBD.pdf")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono 6.8 prova solo ad eseguire il documento: lo apre xdg-open
+            System.Diagnostics.Process.Start("xdg-open", "manuale_PBD.pdf")
+        End Try
     End Sub
 
     Private Sub Btn_registrazione_Click(sender As Object, e As EventArgs) Handles Btn_registrazione.Click

@@ -150,7 +150,11 @@ Partial Public Class edit_nut
     End Function
 
     Private Sub SalvaToolStripButton_Click(sender As Object, e As EventArgs) Handles SalvaToolStripButton.Click
-        nut_DG.EndEdit()
+        'Un testo che non è un numero resta nella cella in modifica: la riga non si può salvare
+        If Not nut_DG.EndEdit() Then
+            MessageBox.Show("Correggere i valori errati prima di continuare.", "Errore - Dati errati", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         TabalimentiBindingSource.EndEdit()
         'Ricrea le righe della griglia: confermata la riga nuova, Mono ne aggiunge una vuota
         TabalimentiBindingSource.ResetBindings(False)
