@@ -58,7 +58,11 @@ namespace BelbeRia
                 renderer.PdfDocument.Save(filename);
 
                 if ((bool)ht["oview"])
-                    Process.Start(filename);
+                {
+                    // Mono runs only executables through the shell: a document goes to xdg-open.
+                    try { Process.Start(filename); }
+                    catch (System.ComponentModel.Win32Exception) { Process.Start("xdg-open", "\"" + filename + "\""); }
+                }
 
                 IsOK = true;
             }
