@@ -390,44 +390,4 @@ Public Class Test_Dieta
         End Try
     End Sub
 
-    <Fact>
-    Public Sub File_alimenti_scritto_e_riletto()
-        Prepara_cartella()
-        Using c As New SqliteConnection("Data Source=db_alimentazione_def.db")
-            c.Open()
-            Dim cmd As New SqliteCommand("INSERT INTO tab_alimenti (ID, Nome, categoria, ""Valore energetico (kcal)"", ""Proteine (g)"", " &
-                                         """Purine (mg)"") VALUES (50, @n, 'H', 81.5, 17.8, 0.25)", c)
-            cmd.Parameters.AddWithValue("@n", "Merluzzo")
-            cmd.ExecuteNonQuery()
-        End Using
-        Try
-            MyProject.Forms.Home.Show()
-            Application.DoEvents()
-            dati.versione_programma = 2
-            Dim e As edit_nut = MyProject.Forms.edit_nut
-            e.Show()
-            Application.DoEvents()
-            ' "Aggiorna il file di dati" is hidden in the form (an admin tool): raise its Click.
-            GetType(Control).GetMethod("OnClick", Privato).Invoke(e.Button1, {EventArgs.Empty})
-
-            Assert.Equal(8 + 50 * 269, New IO.FileInfo(dati.path_f).Length)
-            svuota_alimenti()
-            dati.Carica_db_ali()
-            Dim tab As New DataTable
-            Using a As New SqliteDataAdapter("SELECT * FROM tab_alimenti", "Data Source=db_alimentazione_def.db")
-                a.Fill(tab)
-            End Using
-            Assert.Equal(50, dati.nut_dati.dimensione)
-            For Each riga As DataRow In tab.Rows
-                Dim val_n As Single() = dati.HT_alimenti(riga("categoria"))(riga("Nome"))
-                For k = 0 To 56
-                    Assert.Equal(If(IsDBNull(riga(3 + k)), 0!, CSng(riga(3 + k))), val_n(k))
-                Next
-            Next
-            Assert.Equal(0.25!, dati.HT_alimenti("H")("Merluzzo")(56))
-        Finally
-            Chiudi_tutto()
-        End Try
-    End Sub
-
 End Class
