@@ -62,7 +62,16 @@ Partial Public Class work
         a_d_old = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).a_d_old_ani
         t_all = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).t_all_ani
         all = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).all_ani
-        note = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).nome_ani
+        note = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).Note_ani
+        ' EditForm stores the notes as RTF: their plain text goes into the anamnesis, and notes that
+        ' are not RTF stay as they are.
+        Using rtb As New RichTextBox
+            Try
+                rtb.Rtf = note
+                note = rtb.Text
+            Catch ex As Exception
+            End Try
+        End Using
         ' Field values go into the RTF as they are, so a backslash or brace in a value is read as
         ' RTF markup. \b and \b0 switch bold on and off and \par breaks the line; vbNewLine alone
         ' does not end a paragraph in RTF.

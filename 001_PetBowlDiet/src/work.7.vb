@@ -472,6 +472,10 @@ Partial Public Class work
                             Else
                                 Db_alimentazione_defDataSet.tab_menu.FindByid_menu(ind_menu(con))(coq) = dieta_tab_nomi(con, coq - 3)
                             End If
+                        Else
+                            ' An emptied slot is stored as a new save leaves it: both columns at their default.
+                            Db_alimentazione_defDataSet.tab_menu.FindByid_menu(ind_menu(con))(coq) = Db_alimentazione_defDataSet.tab_menu.Columns(coq).DefaultValue
+                            Db_alimentazione_defDataSet.tab_menu.FindByid_menu(ind_menu(con))(coq + 11) = Db_alimentazione_defDataSet.tab_menu.Columns(coq + 11).DefaultValue
                         End If
                     Next
                 Next

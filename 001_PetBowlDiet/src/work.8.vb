@@ -183,6 +183,8 @@ Partial Public Class work
 
     Private Sub Back_elenco_BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back_elenco_BT.Click
         Esci_gestione_dati()
+        stato = 10
+        svuotaselezioni_cerca()
     End Sub
 
     Private Sub DG_diete_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_diete.CellClick
@@ -272,6 +274,8 @@ Partial Public Class work
                 TableAdapterManager.UpdateAll(Db_alimentazione_defDataSet)
                 Aggiorna_dataset()
                 Esci_gestione_dati()
+                stato = 10
+                svuotaselezioni_cerca()
             End If
 
         End If
@@ -292,6 +296,8 @@ Partial Public Class work
                 TableAdapterManager.UpdateAll(Db_alimentazione_defDataSet)
                 Aggiorna_dataset()
                 Esci_gestione_dati()
+                stato = 10
+                svuotaselezioni_cerca()
             End If
 
 
@@ -321,6 +327,8 @@ Partial Public Class work
                     TableAdapterManager.UpdateAll(Db_alimentazione_defDataSet)
                     Aggiorna_dataset()
                     Esci_gestione_dati()
+                    stato = 10
+                    svuotaselezioni_cerca()
                 End If
             Else
                 MessageBox.Show("Selezionare una dieta prima di proseguire.", "Errore - Dati mancanti", MessageBoxButtons.OK, MessageBoxIcon.Error)

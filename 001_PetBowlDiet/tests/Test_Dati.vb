@@ -327,6 +327,13 @@ Public Class Test_Dati
         Assert.True(menu(2).IsNull("t_prot"))
 
         ' Closed, then loaded again from Cerca e Carica with the same foods and quantities.
+        w = Ricarica(w)
+        g0 = Giorno(w, 0) : g1 = Giorno(w, 1)
+        Assert.Equal({cibi(0), "120", cibi(1), "120", cibi(2), "70"}, {g0.A0.lista_a.Text, g0.A0.peso.Text, g1.A0.lista_a.Text, g1.A0.peso.Text, g1.A1.lista_a.Text, g1.A1.peso.Text})
+    End Sub
+
+    ' The diet grid closed, then Tom's diet loaded again from Cerca e Carica.
+    Private Function Ricarica(w As work) As work
         w.BT_esci.PerformClick()
         Application.DoEvents()
         home.carica_cEc_b.PerformClick()
@@ -337,8 +344,47 @@ Public Class Test_Dati
         w.BT_carica_dieta.PerformClick()
         Application.DoEvents()
         Assert.Equal("Carica dieta per Tom: Tom_diet", w.Text)
-        g0 = Giorno(w, 0) : g1 = Giorno(w, 1)
-        Assert.Equal({cibi(0), "120", cibi(1), "120", cibi(2), "70"}, {g0.A0.lista_a.Text, g0.A0.peso.Text, g1.A0.lista_a.Text, g1.A0.peso.Text, g1.A1.lista_a.Text, g1.A1.peso.Text})
+        Return w
+    End Function
+
+    <Fact>
+    Public Sub Sovrascrivere_la_dieta_svuota_lo_spazio_tolto()
+        Semina()
+        Dim w = Apri_griglia()
+        Giorno(w, 0).A0.lista_a.SelectedIndex = 1
+        Giorno(w, 1).A0.lista_a.SelectedIndex = 2
+        Dim cibo = Giorno(w, 1).A0.lista_a.Text
+        Risposta = DialogResult.Yes
+        w.BT_save_dieta.PerformClick()
+        ' Monday's food removed ("---"): the incomplete slot is dropped and the diet overwritten.
+        Giorno(w, 0).A0.lista_a.SelectedIndex = 0
+        Messaggi.Clear()
+        w.BT_save_dieta.PerformClick()
+        Assert.Contains("Attenzione - Salvataggio: La dieta verrà sovrascritta. Procedere comunque?", Messaggi)
+        w = Ricarica(w)
+        Assert.Equal({"---", "0", cibo, "120"}, {Giorno(w, 0).A0.lista_a.Text, Giorno(w, 0).A0.peso.Text, Giorno(w, 1).A0.lista_a.Text, Giorno(w, 1).A0.peso.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Dopo_la_gestione_dati_le_liste_tornano_alla_selezione()
+        Semina()
+        home.carica_cEc_b.PerformClick()
+        Application.DoEvents()
+        Dim w = MyProject.Forms.work
+        ' Rex deleted from the data screen: nothing of his stays selected.
+        Clic(w.DG_clienti, Fila(w.DG_clienti, "Rex"), 10)
+        Risposta = DialogResult.Yes
+        w.eliminadati_animale_BT.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(10, w.stato)
+        Assert.False(w.BT_nuovadieta_per.Enabled Or w.BT_carica_dieta.Enabled Or w.BT_cancelladieta.Enabled)
+        Assert.Equal({0, 0, 0}, {w.animale_id_select, w.dieta_id_editor, w.cliente_id_editor})
+        ' Max's diet, the one left in the list, is selected and loaded.
+        Clic(w.DG_diete, 0, 2)
+        Assert.True(w.BT_carica_dieta.Enabled)
+        w.BT_carica_dieta.PerformClick()
+        Application.DoEvents()
+        Assert.Equal("Carica dieta per Max: Max_base", w.Text)
     End Sub
 
     <Fact>

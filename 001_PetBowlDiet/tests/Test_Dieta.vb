@@ -74,7 +74,7 @@ Public Class Test_Dieta
             Assert.Equal("Nuova dieta per Fido - Opzioni", w.Text)
             ' 31.1 * 10 + 70 = 381; active: x 1.2; 10 kg at 3 % = 300 g; adult dog minimums.
             Assert.Equal("381", w.rer_bas_LAB.Text)
-            Assert.Equal("457.2", w.rer_mant_LAB.Text)
+            Assert.Equal("457,2", w.rer_mant_LAB.Text)
             Assert.Equal("(Peso calcolato: 300 g)", w.Label_pesosuggerito.Text)
             Assert.Equal("300", w.TX_peso_tot_gg.Text)
             Assert.Equal(1, w.opz_dieta.Tab_minimi)
@@ -109,16 +109,16 @@ Public Class Test_Dieta
             Assert.False(lun.A0.peso.Enabled)
 
             lun.A0.lista_a.SelectedItem = "Pollo, petto senza pelle"
-            Assert.Equal("42.86", w.TX_peso.Text)     ' 300 g / 7 days
-            Assert.Equal("72.13", w.TX_kal.Text)      ' 168.3 kcal x 3 / 7
+            Assert.Equal("42,86", w.TX_peso.Text)     ' 300 g / 7 days
+            Assert.Equal("72,13", w.TX_kal.Text)      ' 168.3 kcal x 3 / 7
             Assert.True(w.ic_allerta_dieta.Visible)   ' far below 457.2 kcal and the minimums
             lun.A1.peso.Text = "50"
             Perde_fuoco(lun.A1.peso)
             lun.A1.lista_a.SelectedItem = "Carote"
             Assert.Equal("50", w.TX_peso.Text)
-            Assert.Equal("74.5", w.TX_kal.Text)
+            Assert.Equal("74,5", w.TX_kal.Text)
             ' Proteins per 100 g of dry weight: (65.43 + 0.475) / (350 - 245.295) x 100.
-            Assert.Equal("62.94", w.TX_p100proteine.Text)
+            Assert.Equal("62,94", w.TX_p100proteine.Text)
 
             ' Day menu: copy Monday, paste on Tuesday.
             lun.menu_cliccato(lun.giorno_menu, New ToolStripItemClickedEventArgs(lun.copia_g))
@@ -134,7 +134,7 @@ Public Class Test_Dieta
             mar.menu_cliccato(mar.giorno_menu, New ToolStripItemClickedEventArgs(mar.informa_g))
             Assert.Equal("Valori nutrizionali giornalieri: Martedì", w.info_dieta_gb.Text)
             Assert.Equal("350", w.TX_peso.Text)
-            Assert.Equal("521.51", w.TX_kal.Text)
+            Assert.Equal("521,51", w.TX_kal.Text)
             w.BT_dieta_tot.PerformClick()
             Assert.Equal("Valori nutrizionali medi giornalieri", w.info_dieta_gb.Text)
 
@@ -175,7 +175,7 @@ Public Class Test_Dieta
         Try
             Dim w = Apri_opzioni(id, 3)
             Assert.True(w.GB_opz_gatto.Visible)
-            Assert.Equal("194.4", w.rer_mant_LAB.Text)
+            Assert.Equal("194,4", w.rer_mant_LAB.Text)
             w.RB_gatto_1.Checked = True              ' 90 % animal part, 10 % vegetables
             w.proc_dieta_B.PerformClick()
             Application.DoEvents()
@@ -192,7 +192,7 @@ Public Class Test_Dieta
             lun.A10.peso.Text = "1"
             Perde_fuoco(lun.A10.peso)
             Assert.Equal(4, dati.dieta_tab_categoria(0, 10))
-            Assert.Equal("9.86", w.TX_peso.Text)      ' (54 + 15) g / 7
+            Assert.Equal("9,86", w.TX_peso.Text)      ' (54 + 15) g / 7
 
             w.b_nutrienti.PerformClick()
             Application.DoEvents()
@@ -201,7 +201,7 @@ Public Class Test_Dieta
             Assert.Equal(57, r.tabella_nut.Rows.Count)
             Assert.Equal("Valori medi giornalieri", r.titolo1.Text)
             Assert.Equal(21.81! * 0.54! / 7, CSng(r.tabella_nut.Rows(2).Cells(1).Value), 3)
-            Assert.StartsWith("Valore minimo: 194.4", r.tabella_nut.Rows(0).Cells(1).ToolTipText)
+            Assert.StartsWith("Valore minimo: 194,4", r.tabella_nut.Rows(0).Cells(1).ToolTipText)
             Assert.StartsWith("Valore minimo consigliato: ", r.tabella_nut.Rows(2).Cells(1).ToolTipText)
             Assert.StartsWith("Nessun valore minimo consigliato", r.tabella_nut.Rows(1).Cells(1).ToolTipText)
             Assert.Equal(Color.Red, r.tabella_nut.Rows(0).Cells(1).Style.ForeColor)
@@ -216,6 +216,50 @@ Public Class Test_Dieta
             Assert.Equal(10, righe.Length)
             Assert.Equal("Tonno [Pesce]", righe(0))
             Assert.Equal("Manzo, coscia [Fonti di proteine animali]", righe(1))
+        Finally
+            Chiudi_tutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Quantita_con_la_virgola_o_con_il_punto()
+        Prepara_cartella()
+        Dim id = Aggiungi_animale("Micia", "Gatto", "Adulto", "Tutte le altre razze", "Attività media / può uscire", 4, 4)
+        Try
+            Dim w = Apri_opzioni(id, 3)
+            w.RB_gatto_1.Checked = True
+            w.proc_dieta_B.PerformClick()
+            Application.DoEvents()
+            Dim a = Giorno(w, 0).A10
+            a.lista_c.SelectedItem = "Olio omega-6"
+            a.lista_a.SelectedItem = "Olio di girasole"
+            ' One and a half spoons of 15 g, however the decimal separator is typed.
+            For Each testo In {"1,5", "1.5"}
+                a.peso.Text = testo
+                Perde_fuoco(a.peso)
+                Assert.Equal(1.5!, dati.dieta_tab_quantita(0, 10))
+                Assert.Equal(22.5!, dati.peso_dieta_totale, 3)
+            Next
+        Finally
+            Chiudi_tutto()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Anamnesi_con_le_note_dell_animale()
+        Prepara_cartella()
+        Dim id = Aggiungi_animale("Fido", "Cane", "Adulto", "Tutte le altre razze", "Sportivo", 10, 10)
+        ' The notes as EditForm stores them, in RTF.
+        Using rtb As New RichTextBox With {.Text = "Allergico al pollo."}, c As New SqliteConnection("Data Source=db_alimentazione_def.db")
+            c.Open()
+            Dim cmd As New SqliteCommand("UPDATE tab_animali SET Note_ani = @n WHERE id_ani = @id", c)
+            cmd.Parameters.AddWithValue("@n", rtb.Rtf)
+            cmd.Parameters.AddWithValue("@id", id)
+            cmd.ExecuteNonQuery()
+        End Using
+        Try
+            Dim w = Apri_opzioni(id, 0)
+            Assert.Equal("Allergico al pollo.", w.RT_anamnesi_animale.Text.Split({"Note:"}, StringSplitOptions.None).Last().Trim())
         Finally
             Chiudi_tutto()
         End Try

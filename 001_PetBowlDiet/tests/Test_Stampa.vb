@@ -38,7 +38,7 @@ Public Class Test_Stampa
         ef.BtnExportPDF.PerformClick()
         Application.DoEvents()
 
-        ' IsOK closes the form; the file is a PDF: cover, week, summary and nutrients, notes.
+        ' IsOK closes the form; the file is a PDF: cover, week, summary, notes.
         Assert.True(ef.IsDisposed)
         Assert.DoesNotContain(Messaggi, Function(m) m.StartsWith("Errore"))
         Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(pdf), 0, 4))
@@ -51,6 +51,39 @@ Public Class Test_Stampa
         Risposta = DialogResult.Yes
         w.Close()
         home.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Demo_non_stampa_la_tabella_dei_nutrienti()
+        Dim d = Prepara_cartella()
+        Impostazioni_di_partenza()
+        dati.versione_programma = 0
+        Dim home As New Home
+        home.Show()
+        Application.DoEvents()
+        Dim w = Alla_griglia(home)
+        Try
+            w.BT_save_print.PerformClick()
+            Application.DoEvents()
+            Dim ef = MyProject.Forms.ExportForm
+            Assert.False(ef.ChBNut.Checked)
+            Assert.False(ef.ChBNote.Checked)
+            Dim pdf = IO.Path.Combine(d, "dieta.pdf")
+            Rispondi(ef.SaveFileDialog1, pdf)
+            ef.BtnExportPDF.PerformClick()
+            Application.DoEvents()
+            Assert.True(ef.IsDisposed)
+            Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(pdf), 0, 4))
+            ' The document that BelbeRia renders from the same table holds no nutrient table.
+            Dim doc = BelbeRia.Diets.CreateDiet(dati.ht)
+            Dim tabelle = doc.Sections.Cast(Of MigraDoc.DocumentObjectModel.Section).SelectMany(Function(s) s.Elements.OfType(Of MigraDoc.DocumentObjectModel.Tables.Table))
+            Assert.DoesNotContain(tabelle, Function(t) t.Style = "tablenut")
+        Finally
+            Risposta = DialogResult.Yes
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                f.Close()
+            Next
+        End Try
     End Sub
 
     <Fact>
