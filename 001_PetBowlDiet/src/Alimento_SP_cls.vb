@@ -98,7 +98,7 @@ Public Class Alimento_SP_cls : Inherits Panel
                     nome_v = "---"
                 End If
                 lista_a.Enabled = True
-                peso.Enabled = True
+                peso.Enabled = Not protezione
                 String_to_cmbox(lista_a, nome_v)
                 u.Text = "(" & umis_tab_a(categoria_v) & ")"
             End If
@@ -235,11 +235,13 @@ Public Class Alimento_SP_cls : Inherits Panel
                 lista_a.Enabled = True
                 peso.Enabled = True
                 ' The old amount belonged to a food of the previous category, so the weight
-                ' restarts at 0 and the box is enabled.
+                ' restarts at 0 and the box is enabled: an empty slot, complete and without error.
                 peso_v = 0
                 peso.Text = 0
                 peso.BackColor = SystemColors.Window
                 lista_a.BackColor = SystemColors.Window
+                al_completo = True
+                peso_cor = True
                 dieta_tab_categoria(gg, n_alimento) = categoria_v
                 RaiseEvent Invio_dato_a(peso_v, nome_v, n_alimento)
             Else
@@ -257,6 +259,7 @@ Public Class Alimento_SP_cls : Inherits Panel
                 peso.BackColor = SystemColors.Window
                 lista_a.BackColor = SystemColors.Window
                 al_completo = True
+                peso_cor = True
                 dieta_tab_categoria(gg, n_alimento) = categoria_v
                 RaiseEvent Invio_dato_a(peso_v, nome_v, n_alimento)
             End If

@@ -125,6 +125,8 @@ Public Class EditForm
         Catch ex As Exception
             RichTextBox1.Text = original_text
         End Try
+        ' FormClosing compares with the control's own RTF of the loaded text.
+        original_text = RichTextBox1.Rtf
         punt_sub_testo = p
         leggiescrivi = edit
         If leggiescrivi Then

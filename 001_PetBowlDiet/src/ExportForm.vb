@@ -52,12 +52,11 @@ Public Class ExportForm
         ChBNut.Checked = My.Settings.onut
         ChBSett.Checked = My.Settings.osett
         ChBInfoGen.Checked = My.Settings.oinfogencheck
-        ' Each load rereads the RTF from the stored path, so the stored RTF is replaced by the
-        ' file's current contents. Edits made only through EditForm are lost if the file was not
-        ' changed. If the read fails, the previously stored RTF is kept.
+        ' A load reads the RTF from the stored path only when no RTF is stored, so edits made
+        ' through EditForm are kept. If the read fails, the previously stored RTF is kept.
         If My.Settings.oinfogencheck = True Then
             TxBInfoGen.Text = My.Settings.oinfogenpath
-            If TxBInfoGen.Text <> "" Then
+            If TxBInfoGen.Text <> "" And My.Settings.oinfogenrtf = "" Then
                 Try
                     ' EditForm.RichTextBox1 is one buffer shared by all three sections. Its Rtf is
                     ' only meaningful right after the LoadFile that filled it.
@@ -74,7 +73,7 @@ Public Class ExportForm
         ChBInfoNut.Checked = My.Settings.oinfonutcheck
         If My.Settings.oinfonutcheck = True Then
             TxBInfoNut.Text = My.Settings.oinfonutpath
-            If TxBInfoNut.Text <> "" Then
+            If TxBInfoNut.Text <> "" And My.Settings.oinfonutrtf = "" Then
                 Try
                     EditForm.RichTextBox1.LoadFile(TxBInfoNut.Text)
                     TxBInfoNut.BackColor = SystemColors.Window
@@ -89,7 +88,7 @@ Public Class ExportForm
         ChBNote.Checked = My.Settings.onotecheck
         If My.Settings.onotecheck = True Then
             TxBNote.Text = My.Settings.onotepath
-            If TxBNote.Text <> "" Then
+            If TxBNote.Text <> "" And My.Settings.onotertf = "" Then
                 Try
                     EditForm.RichTextBox1.LoadFile(TxBNote.Text)
                     TxBNote.BackColor = SystemColors.Window

@@ -31,7 +31,8 @@ Public Class report_nut
     Public Sub nut_menu_apri(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim conta As Integer = 0
         Dim risultato As String = ""
-        If e.Button = System.Windows.Forms.MouseButtons.Right Then
+        ' A right-click on the column header (row -1) names no nutrient.
+        If e.Button = System.Windows.Forms.MouseButtons.Right And cellX >= 0 Then
             ' Sorts foods on nutrient column "n<row>", highest first, with ties ordered by cat.
             ' The first ten rows are listed.
             dati.vista_tab_nut.Sort = "n" & cellX & "  DESC , cat DESC"

@@ -31,7 +31,7 @@ Partial Public Class work
     incompleti_ins = 0 : errori_ins = 0
     If mail_cl_tbx.Text = "" And d_obbligatori = True Then
       BorderColor(mail_cl_tbx, Tomato) : incompleti_ins += 1
-    ElseIf controllo_dati.mail_valida(mail_cl_tbx.Text) = True Then
+    ElseIf mail_cl_tbx.Text = "" Or controllo_dati.mail_valida(mail_cl_tbx.Text) = True Then
       mail_cl_tbx.BackColor = SystemColors.Window  'nessun errore
       BorderColor(mail_cl_tbx, SystemColors.Window)
     Else
@@ -48,7 +48,7 @@ Partial Public Class work
     End If
     If tel_cl_tbx.Text = "" And d_obbligatori = True Then
       incompleti_ins += 1 : BorderColor(tel_cl_tbx, Tomato)
-    ElseIf IsNumeric(tel_cl_tbx.Text) Then
+    ElseIf tel_cl_tbx.Text = "" Or IsNumeric(tel_cl_tbx.Text) Then
       tel_cl_tbx.BackColor = SystemColors.Window
       BorderColor(tel_cl_tbx, SystemColors.Window)
     Else
@@ -84,7 +84,10 @@ Partial Public Class work
             BorderColor(peso_ani_tb, SystemColors.Window)
           End If
         Else
-          peso_ani_tb.Text.Replace(".", ",")
+          ' A typed dot becomes the decimal comma; the caret stays where it was.
+          Dim pos As Integer = peso_ani_tb.SelectionStart
+          peso_ani_tb.Text = peso_ani_tb.Text.Replace(".", ",")
+          peso_ani_tb.SelectionStart = pos
           If IsNumeric(peso_ani_tb.Text) Then
             ' A value of zero or below is an error, for example "0" adds 1 to errori_ins. It also
             ' counts as missing, with a red border, only when the species isn't "Altro" and
@@ -118,7 +121,9 @@ Partial Public Class work
             BorderColor(peso_medio_ad_tb, SystemColors.Window)
           End If
         Else
-          peso_medio_ad_tb.Text.Replace(".", ",")
+          Dim pos As Integer = peso_medio_ad_tb.SelectionStart
+          peso_medio_ad_tb.Text = peso_medio_ad_tb.Text.Replace(".", ",")
+          peso_medio_ad_tb.SelectionStart = pos
           If IsNumeric(peso_medio_ad_tb.Text) Then
             If CDbl(peso_medio_ad_tb.Text) > 0 Then
               peso_medio_ad_tb.BackColor = SystemColors.Window

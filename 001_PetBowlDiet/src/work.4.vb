@@ -4,11 +4,12 @@ Partial Public Class work
     Public Sub Salva_form_animale_singolo(ByRef row As db_alimentazione_defDataSet.tab_animaliRow)
         row.nome_ani = nome_ani_tbx.Text
         row.razza_ani = razza_ani_tbx.Text
-        ' Val reads only leading digits. For example, "12 mesi" gives 12 and "abc" gives 0.
+        ' Val reads only leading digits. For example, "12 mesi" gives 12 and "abc" gives 0. Val
+        ' reads a dot as the decimal point, so the weights' decimal comma is turned into one.
         row.eta_ani = Val(eta_ani_tbx.Text)
         row.ster_ani = dati.Cmbox_to_string(stato_fisio_CB)
         row.ff_ani = dati.Cmbox_to_string(Ff_ani_cbx)
-        row.peso_ani = Val(peso_ani_tb.Text)
+        row.peso_ani = Val(peso_ani_tb.Text.Replace(",", "."))
         row.specie_ani = dati.Cmbox_to_string(specie_ani_CB, specie_ani_tb)
         row.Tipo_razza_ani = dati.Cmbox_to_string(tip_razza_ani_CB)
         ' If neither radio button is checked, the sex is stored as an empty string.
@@ -35,7 +36,7 @@ Partial Public Class work
         row.a_d_12_ani = dati.Ckbox_to_string(CK_a_d12, a_d12_tbx)
         row.a_d_old_ani = a_d_old_tbx.Text
         row.Note_ani = note_ani
-        row.peso_medio_a = Val(peso_medio_ad_tb.Text)
+        row.peso_medio_a = Val(peso_medio_ad_tb.Text.Replace(",", "."))
     End Sub
 
     ''' <summary>

@@ -511,6 +511,8 @@ Partial Public Class work
         For giorno = 0 To 6
             Dim temp_cat(10) As Boolean
             For i = 0 To 10
+                ' An empty compartment names no slot, so it marks none as used.
+                If dati.formazione_tab(giorno, i) < 0 Then Continue For
                 'verifico la struttura formazione per vedere se non ci sono incongruenze con la vecchia Dieta
                 If dati.formazione_tab(giorno, i) >= 100 Then
                     struttura_valida = dati.formazione_tab(giorno, i) - 100

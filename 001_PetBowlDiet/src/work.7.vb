@@ -71,14 +71,16 @@ Partial Public Class work
                                 ' of 3*17/100 = 0.51 and adds 51 to the weight.
                                 val_n_pasto = Molti_nut(HT_alimenti(indice_t_a(dieta_tab_categoria(ag, b)))(dieta_tab_nomi(ag, b)), dieta_tab_quantita(ag, b) * 52 / 100)
                                 peso_dieta_totale = peso_dieta_totale + dieta_tab_quantita(ag, b) * 52
-                            End If
-                            If dieta_tab_nomi(ag, b) = "Uovo, tuorlo" Then
+                            ElseIf dieta_tab_nomi(ag, b) = "Uovo, tuorlo" Then
                                 val_n_pasto = Molti_nut(HT_alimenti(indice_t_a(dieta_tab_categoria(ag, b)))(dieta_tab_nomi(ag, b)), dieta_tab_quantita(ag, b) * 17 / 100)
                                 peso_dieta_totale = peso_dieta_totale + dieta_tab_quantita(ag, b) * 17
-                            End If
-                            If dieta_tab_nomi(ag, b) = "Uovo, albume" Then
+                            ElseIf dieta_tab_nomi(ag, b) = "Uovo, albume" Then
                                 val_n_pasto = Molti_nut(HT_alimenti(indice_t_a(dieta_tab_categoria(ag, b)))(dieta_tab_nomi(ag, b)), dieta_tab_quantita(ag, b) * 35 / 100)
                                 peso_dieta_totale = peso_dieta_totale + dieta_tab_quantita(ag, b) * 35
+                            Else
+                                ' Any other animal product is counted in grams, as in Case Else.
+                                val_n_pasto = Molti_nut(HT_alimenti(indice_t_a(dieta_tab_categoria(ag, b)))(dieta_tab_nomi(ag, b)), dieta_tab_quantita(ag, b) / 100)
+                                peso_dieta_totale = peso_dieta_totale + dieta_tab_quantita(ag, b)
                             End If
                         Case Else
                             ' The quantity is taken as is, so 150 gives a factor of 1.5 and adds
@@ -176,8 +178,8 @@ Partial Public Class work
                     Else
                         ris = Salva_db_dieta(0)
                     End If
-                    ' The change count is cleared whether or not a write happened.
-                    numero_variazioni = 0
+                    ' The change count is cleared only when the diet was written.
+                    If ris Then numero_variazioni = 0
                 End If
 
             End If
@@ -236,7 +238,8 @@ Partial Public Class work
             ' without a save.
             risultato = Salva_db_dieta(2)
         Else
-            If save = 0 Then
+            ' As with Salva, a new name saves a new diet.
+            If save = 0 Or TX_nome_dieta.Text <> opz_dieta.nome_d Then
                 risultato = Salva_db_dieta(0)
             Else
                 risultato = Salva_db_dieta(1)

@@ -167,8 +167,9 @@ Partial Public Class work
                 stringa_cerca(0) = ""
             Else
                 ' Doubling each single quote keeps the typed text inside its quoted literal in the
-                ' RowFilter expression. For example, O'Neil becomes O''Neil.
-                Dim testo_cerca As String = TB_cerca.Text.Replace("'", "''")
+                ' RowFilter expression. For example, O'Neil becomes O''Neil. Brackets, * and % are
+                ' put in brackets, so LIKE takes them as plain characters.
+                Dim testo_cerca As String = System.Text.RegularExpressions.Regex.Replace(TB_cerca.Text.Replace("'", "''"), "[\[\]*%]", "[$0]")
                 ' Slot 0 holds the text filter, slot 1 the species and slot 2 the no-diet filter.
                 ' Each handler rewrites only its own slot and then calls Applica_filtro. The % on
                 ' both sides matches the text anywhere in any of the five name columns.

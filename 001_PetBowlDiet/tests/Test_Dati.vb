@@ -134,6 +134,10 @@ Public Class Test_Dati
         w.tel_cl_tbx.Text = "0612345"
         Assert.Equal(SystemColors.Window, w.mail_cl_tbx.BackColor)
         Compila_animale(w, "Fido", "Cane")
+        ' Weights with a decimal comma or a dot: the dot is shown as a comma.
+        w.peso_ani_tb.Text = "7,5"
+        w.peso_medio_ad_tb.Text = "12.5"
+        Assert.Equal("12,5", w.peso_medio_ad_tb.Text)
         ' Notes of the animal shown, in EditForm; the form waits disabled meanwhile.
         w.note_ani_vis_bt.PerformClick()
         Assert.False(w.Enabled)
@@ -157,7 +161,7 @@ Public Class Test_Dati
         Assert.Equal({"Informazione - Salvataggio dati: I dati sono stati salvati correttamente."}, Messaggi)
         Assert.True(w.GB_nuova_dieta_opzioni.Visible)
         Assert.Equal("Nuova dieta per Fido - Opzioni", w.Text)
-        Assert.Equal("300", w.TX_peso_tot_gg.Text)
+        Assert.Equal("225", w.TX_peso_tot_gg.Text)     ' 3 % of 7.5 kg
 
         Dim ds = Rileggi()
         Dim cl = ds.tab_clienti.Single()
@@ -167,6 +171,7 @@ Public Class Test_Dati
         Assert.Equal({"Cane", "Gatto"}, ani.Select(Function(a) a.specie_ani))
         Assert.All(ani, Sub(a) Assert.Equal(cl("id_cli"), a("id_cli")))
         Assert.Contains("Allergico al pollo", ani(0).Note_ani)
+        Assert.Equal({7.5!, 12.5!}, {ani(0).peso_ani, ani(0).peso_medio_a})
         Assert.Equal(10, ani(1).peso_ani)
     End Sub
 
@@ -198,8 +203,10 @@ Public Class Test_Dati
         Assert.Equal({"Errore - Dati mancanti: Inserire le informazioni mancanti prima di continuare."}, Messaggi)
         Assert.Equal(0, Rileggi().tab_clienti.Count)
 
-        ' Without d_obbligatori weight and age may stay empty (e-mail and phone stay required).
+        ' Without d_obbligatori weight, age, e-mail and phone may stay empty.
         dati.d_obbligatori = False
+        w.mail_cl_tbx.Text = ""
+        w.tel_cl_tbx.Text = ""
         Risposta = DialogResult.Yes
         w.rimuovi_tab_animale(0)
         Assert.Equal("Micio", w.nome_ani_tbx.Text)
@@ -209,6 +216,7 @@ Public Class Test_Dati
         w.salva_cl_b.PerformClick()
         Assert.Equal({"Informazione - Salvataggio dati: I dati sono stati salvati correttamente."}, Messaggi)
         Assert.Equal("Micio", Rileggi().tab_animali.Single().nome_ani)
+        Assert.Equal("", Rileggi().tab_clienti.Single().tel_cli)
     End Sub
 
     <Fact>
@@ -222,6 +230,11 @@ Public Class Test_Dati
         Assert.Equal({"Bun", "Max", "Rex", "Tom"}, nomi())
         w.TB_cerca.Text = "verd"
         Assert.Equal({"Bun", "Tom"}, nomi())
+        ' Wildcards and brackets typed in the search are looked for as they are.
+        w.TB_cerca.Text = "ver*di"
+        Assert.Empty(nomi())
+        w.TB_cerca.Text = "[Tom"
+        Assert.Empty(nomi())
         w.TB_cerca.Text = ""
         w.RB_cane.Checked = True
         Assert.Equal({"Max", "Rex"}, nomi())
@@ -415,6 +428,12 @@ Public Class Test_Dati
         w.BT_save_dieta.PerformClick()
         Assert.Equal({"Attenzione - Salvataggio: La dieta verrà sovrascritta. Procedere comunque?"}, Messaggi)
         Assert.Equal(30, Rileggi().tab_menu.Single(Function(m) m("id_die") = w.dieta_id_editor AndAlso m("gio_menu") = 0)("p_veg"))
+        ' The unsaved change still asks before the grid is closed.
+        Risposta = DialogResult.No
+        Messaggi.Clear()
+        w.BT_esci.PerformClick()
+        Assert.Equal({"Attenzione - Chiusura finestra: La finestra attuale verrà chiusa causando la perdita dei dati non salvati." & Environment.NewLine & "Procedere comunque?"}, Messaggi)
+        Assert.True(w.Visible)
         ' Another name saves a second diet beside the first.
         w.TX_nome_dieta.Text = "Tom_bis"
         Risposta = DialogResult.Yes
@@ -422,6 +441,48 @@ Public Class Test_Dati
         Dim ds = Rileggi()
         Assert.Equal({"Max_base", "Rex_base", "Tom_bis", "Tom_diet"}, ds.tab_diete.Select(Function(d) d.nome_die).OrderBy(Function(n) n))
         Assert.Equal(40, ds.tab_menu.Single(Function(m) m("id_die") = w.dieta_id_editor AndAlso m("gio_menu") = 0)("p_veg"))
+        ' Renamed again, then "Salva e stampa": a third diet, the others unchanged.
+        w.TX_nome_dieta.Text = "Tom_ter"
+        Peso(a, "50")
+        w.BT_save_print.PerformClick()
+        Application.DoEvents()
+        ds = Rileggi()
+        Assert.Equal({"Max_base", "Rex_base", "Tom_bis", "Tom_diet", "Tom_ter"}, ds.tab_diete.Select(Function(d) d.nome_die).OrderBy(Function(n) n))
+        Assert.Equal(40, ds.tab_menu.Single(Function(m) m("id_die") = ds.tab_diete.Single(Function(d) d.nome_die = "Tom_bis")("id_die") AndAlso m("gio_menu") = 0)("p_veg"))
+    End Sub
+
+    <Fact>
+    Public Sub Spazio_libero_di_una_dieta_Special_ricaricata()
+        Semina()
+        ' Max's Monday with a food in the free slot, as a Special diet stores it.
+        Dim ds = Rileggi()
+        Dim lunedi = ds.tab_menu.Single(Function(m) m("id_die") = 2 AndAlso m("gio_menu") = 0)
+        lunedi("t_croc") = "4###Olio di girasole"
+        lunedi("p_croc") = 2
+        Call New T.tab_menuTableAdapter().Update({lunedi})
+        dati.versione_programma = 3
+        home.carica_cEc_b.PerformClick()
+        Application.DoEvents()
+        Dim w = MyProject.Forms.work
+        Clic(w.DG_clienti, Fila(w.DG_clienti, "Max"), 2)
+        Clic(w.DG_diete, 0, 2)
+        w.BT_carica_dieta.PerformClick()
+        Application.DoEvents()
+        Dim g = Giorno(w, 0), a = g.A10
+        Assert.True(a.is_special)
+        Assert.Equal({"Olio omega-6", "Olio di girasole", "2"}, {a.lista_c.Text, a.lista_a.Text, a.peso.Text})
+        ' The saved weight is locked, and the day's menu unlocks it.
+        Assert.False(a.peso.Enabled)
+        g.menu_cliccato(g.giorno_menu, New ToolStripItemClickedEventArgs(g.sblocco_g))
+        Assert.True(a.peso.Enabled)
+        ' A wrong weight, then another category: the emptied slot is no error and the diet saves.
+        Peso(a, "due")
+        a.lista_c.SelectedItem = "Olio omega-3"
+        Risposta = DialogResult.Yes
+        Messaggi.Clear()
+        w.BT_save_dieta.PerformClick()
+        Assert.Equal("Informazione - Salvataggio dati: I dati sono stati salvati correttamente.", Messaggi.Last())
+        Assert.True(Rileggi().tab_menu.Single(Function(m) m("id_die") = 2 AndAlso m("gio_menu") = 0).IsNull("t_croc"))
     End Sub
 
 End Class

@@ -206,6 +206,10 @@ Public Class Test_Dieta
             Assert.StartsWith("Nessun valore minimo consigliato", r.tabella_nut.Rows(1).Cells(1).ToolTipText)
             Assert.Equal(Color.Red, r.tabella_nut.Rows(0).Cells(1).Style.ForeColor)
 
+            ' A right-click on the column header (the grid reports row -1 there) lists nothing.
+            GetType(report_nut).GetMethod("tabella_nut_CellMouseEnter", Privato).Invoke(r, {r.tabella_nut, New DataGridViewCellEventArgs(1, -1)})
+            r.nut_menu_apri(r.tabella_nut, New DataGridViewCellMouseEventArgs(1, -1, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)))
+            Assert.False(MyProject.Forms.nut_consigliati.Visible)
             ' Right-click on the proteins row.
             GetType(DataGridView).GetMethod("OnCellMouseEnter", Privato).Invoke(r.tabella_nut, {New DataGridViewCellEventArgs(1, 2)})
             GetType(DataGridView).GetMethod("OnCellMouseClick", Privato).Invoke(r.tabella_nut,
@@ -376,8 +380,11 @@ Public Class Test_Dieta
                 Tuple.Create(1, 5, "Olio di salmone", 1.0!, 15.0!),
                 Tuple.Create(1, 9, "Uovo, tuorlo", 2.0!, 34.0!),
                 Tuple.Create(2, 9, "Uovo, albume", 3.0!, 105.0!),
+                Tuple.Create(3, 9, "Uovo di quaglia", 20.0!, 20.0!),
                 Tuple.Create(6, 1, "Carote", 100.0!, 100.0!)}
             Dim atteso(56) As Single
+            ' Another egg food added in the editor is counted in grams.
+            dati.HT_alimenti("U")("Uovo di quaglia") = dati.HT_alimenti("U")("Uovo intero di gallina")
             For Each v In voci
                 Metti(v.Item1, v.Item2, v.Item3, v.Item4)
                 Dim val_n As Single() = dati.HT_alimenti(library.indice_t_a(v.Item2))(v.Item3)
@@ -387,13 +394,13 @@ Public Class Test_Dieta
             Next
             w.giorno_settimana = 7
             w.Aggiorna_val_dieta(0)
-            Assert.Equal(536.0!, dati.peso_dieta_totale, 3)
+            Assert.Equal(556.0!, dati.peso_dieta_totale, 3)
             For i = 0 To 56
                 Assert.Equal(atteso(i), dati.val_n_dieta(i), 2)
             Next
-            Assert.Equal(Math.Round(536 / 7, 2).ToString, w.TX_peso.Text)
+            Assert.Equal(Math.Round(556 / 7, 2).ToString, w.TX_peso.Text)
             Assert.Equal(Math.Round(atteso(0) / 7, 2).ToString, w.TX_kal.Text)
-            Assert.Equal(Math.Round(atteso(2) / (536 - atteso(1)) * 100, 2).ToString, w.TX_p100proteine.Text)
+            Assert.Equal(Math.Round(atteso(2) / (556 - atteso(1)) * 100, 2).ToString, w.TX_p100proteine.Text)
         Finally
             Chiudi_tutto()
         End Try

@@ -124,6 +124,14 @@ Public Class Test_Stampa
         Assert.Equal("Dieta casalinga" & vbLf & "acqua fresca", String.Concat(testo.Item1).TrimEnd(vbLf(0)))
         Assert.Equal(1, testo.Item2(testo.Item1.IndexOf("Dieta")))
         Assert.Equal(2, testo.Item2(testo.Item1.IndexOf("acqua")))
+        ' Opened again and closed with its close box, unchanged: no question of lost data.
+        ef.BtnInfoGenEdit.PerformClick()
+        ed = MyProject.Forms.EditForm
+        Messaggi.Clear()
+        ed.Close()
+        Application.DoEvents()
+        Assert.Empty(Messaggi)
+        Assert.True(ef.Enabled)
 
         ' A checked section without text stops the export before the file dialog.
         Clicca(ef.ChBNote)
@@ -131,6 +139,12 @@ Public Class Test_Stampa
         Assert.Contains("Errore - Dati mancanti: Inserire le informazioni mancanti prima di continuare.", Messaggi)
         Assert.Equal(Color.Tomato, ef.TxBNote.BackColor)
         ef.Close()
+        ' Opened again: the edited section stays as edited, not read again from its file.
+        MyProject.Forms.ExportForm.Show()
+        Application.DoEvents()
+        testo = BelbeRia.RichTextParser.StripRichTextFormat(MySettingsProperty.Settings.oinfogenrtf)
+        Assert.Equal(1, testo.Item2(testo.Item1.IndexOf("Dieta")))
+        MyProject.Forms.ExportForm.Close()
     End Sub
 
     <Fact>
