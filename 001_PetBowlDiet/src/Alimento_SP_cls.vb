@@ -347,6 +347,10 @@ Public Class Alimento_SP_cls : Inherits Panel
     Public Sub chiudi()
         ' With stato_tab False, Verifica and aggiorna_alimento_SP skip this panel.
         stato_tab = False
+        RemoveHandler Orecchio.Invio_protezione, AddressOf Peso_SP_edit
+        RemoveHandler Orecchio.Controllo_dati, AddressOf Verifica
+        RemoveHandler Orecchio.elimina_ali, AddressOf chiudi
+        RemoveHandler Orecchio.aggiorna_valori, AddressOf aggiorna_dd
         Me.Finalize()
     End Sub
 

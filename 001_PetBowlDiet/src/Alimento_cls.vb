@@ -235,6 +235,9 @@ Public Class Alimento_cls
     Public Sub chiudi()
         ' With stato_tab False the panel is skipped by Verifica and aggiorna_alimento.
         stato_tab = False
+        RemoveHandler Orecchio.Invio_protezione, AddressOf Me.Peso_edit
+        RemoveHandler Orecchio.Controllo_dati, AddressOf Me.Verifica
+        RemoveHandler Orecchio.elimina_ali, AddressOf Me.chiudi
         Me.Finalize()
     End Sub
 

@@ -14,7 +14,9 @@ Public Class ExportOptionForm
             ' Assigning Text also raises TxBLogo_TextChanged, which loads the preview when the
             ' file exists.
             TxBLogo.Text = My.Settings.hlogopath
+            Dim vecchia As Image = PictureBox1.Image
             If File.Exists(My.Settings.hlogopath) Then PictureBox1.Image = Image.FromFile(My.Settings.hlogopath)
+            If vecchia IsNot Nothing AndAlso vecchia IsNot PictureBox1.Image Then vecchia.Dispose()
         End If
         ChBDate.Checked = My.Settings.bdate
         ' This raises ChBSign_CheckedChanged only when the value is True, since the box starts
@@ -30,7 +32,9 @@ Public Class ExportOptionForm
                 ' Assigning Text raises TxBSignPath_TextChanged, which loads the preview and saves
                 ' when the file exists.
                 TxBSignPath.Text = My.Settings.bsignpath
+                Dim vecchia As Image = PictureBox2.Image
                 If File.Exists(My.Settings.bsignpath) Then PictureBox2.Image = Image.FromFile(My.Settings.bsignpath)
+                If vecchia IsNot Nothing AndAlso vecchia IsNot PictureBox2.Image Then vecchia.Dispose()
             Else
                 TxBSignText.Text = My.Settings.bsigntext
             End If
@@ -132,6 +136,7 @@ Public Class ExportOptionForm
             BtnLogo.Enabled = False
             TxBLogo.Enabled = False
             PictureBox1.Enabled = False
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = Nothing
             ' Clearing the text raises TxBLogo_TextChanged, which ignores an empty path, so
             ' hlogopath keeps the old file for when the logo is enabled again.
@@ -210,7 +215,9 @@ Public Class ExportOptionForm
                     TxBLogo.Text = filepath_logo
                     TxBLogo.BackColor = SystemColors.Window
                     My.Settings.hlogopath = filepath_logo
+                    Dim vecchia As Image = PictureBox1.Image
                     PictureBox1.Image = Image.FromFile(filepath_logo)
+                    If vecchia IsNot Nothing Then vecchia.Dispose()
                 End If
             Catch Ex As Exception
                 MessageBox.Show("Impossibile leggere il file. " & Environment.NewLine & Ex.Message, "Errore - Lettura file", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -232,7 +239,9 @@ Public Class ExportOptionForm
     Private Sub TxBLogo_TextChanged(sender As Object, e As EventArgs) Handles TxBLogo.TextChanged
         If File.Exists(TxBLogo.Text) Then
             My.Settings.hlogopath = TxBLogo.Text
+            Dim vecchia As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(TxBLogo.Text)
+            If vecchia IsNot Nothing Then vecchia.Dispose()
             My.Settings.Save()
         End If
     End Sub
@@ -272,6 +281,7 @@ Public Class ExportOptionForm
             TxBSignText.Text = ""
             TxBSignPath.Text = ""
             BtnSign.Enabled = False
+            If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
             PictureBox2.Image = Nothing
         End If
         My.Settings.Save()
@@ -343,7 +353,9 @@ Public Class ExportOptionForm
                     TxBSignPath.Text = filepath_sign
                     TxBSignPath.BackColor = SystemColors.Window
                     My.Settings.bsignpath = filepath_sign
+                    Dim vecchia As Image = PictureBox2.Image
                     PictureBox2.Image = Image.FromFile(filepath_sign)
+                    If vecchia IsNot Nothing Then vecchia.Dispose()
                 End If
             Catch Ex As Exception
                 MessageBox.Show("Impossibile leggere il file. " & Environment.NewLine & Ex.Message, "Errore - Lettura file", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -374,7 +386,9 @@ Public Class ExportOptionForm
     Private Sub TxBSignPath_TextChanged(sender As Object, e As EventArgs) Handles TxBSignPath.TextChanged
         If File.Exists(TxBSignPath.Text) Then
             My.Settings.bsignpath = TxBSignPath.Text
+            Dim vecchia As Image = PictureBox2.Image
             PictureBox2.Image = Image.FromFile(TxBSignPath.Text)
+            If vecchia IsNot Nothing Then vecchia.Dispose()
             My.Settings.Save()
         End If
     End Sub
@@ -433,24 +447,27 @@ Public Class ExportOptionForm
         ' DrawRectangle covers one pixel more than its width, so the outline spans Left+2 to
         ' Left+32 and the fill spans Left+3 to Left+31. This keeps a one-pixel border, and the
         ' name starts at x 35, past the swatch.
-        e.Graphics.DrawRectangle(New Pen(Brushes.Black), e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
+        e.Graphics.DrawRectangle(Pens.Black, e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
         e.Graphics.FillRectangle(brush, e.Bounds.Left + 3, e.Bounds.Top + 3, 29, e.Bounds.Height - 6)
+        brush.Dispose()
         e.Graphics.DrawString(DirectCast(CmBColor1.Items(e.Index), String), CmBColor1.Font, Brushes.Black, 35, e.Bounds.Top + 2)
     End Sub
 
     Private Sub CmbColor2_DrawItem(sender As Object, e As DrawItemEventArgs) Handles CmBColor2.DrawItem
         If e.Index = -1 Then Exit Sub
         Dim brush As Brush = New SolidBrush(Color.FromName(DirectCast(CmBColor2.Items(e.Index), String)))
-        e.Graphics.DrawRectangle(New Pen(Brushes.Black), e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
+        e.Graphics.DrawRectangle(Pens.Black, e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
         e.Graphics.FillRectangle(brush, e.Bounds.Left + 3, e.Bounds.Top + 3, 29, e.Bounds.Height - 6)
+        brush.Dispose()
         e.Graphics.DrawString(DirectCast(CmBColor2.Items(e.Index), String), CmBColor2.Font, Brushes.Black, 35, e.Bounds.Top + 2)
     End Sub
 
     Private Sub CmbColor3_DrawItem(sender As Object, e As DrawItemEventArgs) Handles CmBColor3.DrawItem
         If e.Index = -1 Then Exit Sub
         Dim brush As Brush = New SolidBrush(Color.FromName(DirectCast(CmBColor3.Items(e.Index), String)))
-        e.Graphics.DrawRectangle(New Pen(Brushes.Black), e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
+        e.Graphics.DrawRectangle(Pens.Black, e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
         e.Graphics.FillRectangle(brush, e.Bounds.Left + 3, e.Bounds.Top + 3, 29, e.Bounds.Height - 6)
+        brush.Dispose()
         e.Graphics.DrawString(DirectCast(CmBColor3.Items(e.Index), String), CmBColor3.Font, Brushes.Black, 35, e.Bounds.Top + 2)
     End Sub
 

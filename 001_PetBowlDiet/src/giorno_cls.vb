@@ -306,7 +306,8 @@ Public Class giorno_cls : Inherits GroupBox
 
     ''' <summary>
     ''' Only used slots are in Controls, so only their menus are disposed here. Controls.Clear
-    ''' removes controls without disposing them, so each menu is disposed before the clear.
+    ''' removes controls without disposing them, so each menu is disposed before the clear and all
+    ''' eleven slots, used or not, after it.
     ''' </summary>
     Public Sub Elimina_giorno()
         For Each item As Object In Me.Controls
@@ -315,6 +316,9 @@ Public Class giorno_cls : Inherits GroupBox
             End If
         Next
         Me.Controls.Clear()
+        For Each slot As Alimento_SP_cls In {A0, A1, A2, A3, A4, A5, A6, A7, A8, A9, A10}
+            slot.Dispose()
+        Next
         Me.Finalize()
     End Sub
 

@@ -115,7 +115,7 @@ Partial Public Class work
             Label12.Text = "Peso (Kg) (#)"
             Label15.Text = "Peso adulto medio (Kg) (#)"
             Label41.Text = "(*) Campo obbligatorio  (#) Campo necessario per calcolo automatico dei parametri della dieta."
-            CB_att_fis.Items.Add("Altro")
+            If Not CB_att_fis.Items.Contains("Altro") Then CB_att_fis.Items.Add("Altro")
             CB_att_fis_txt.Visible = True
         Else
             GB_dati_fattura.Visible = False

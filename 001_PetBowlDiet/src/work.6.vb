@@ -175,7 +175,7 @@ Partial Public Class work
     ''' </summary>
     Private Function TX_generic_LostFocus(sender As Object)
         Dim temp As Boolean = False
-        sender.Text.replace(".", ",")
+        sender.Text = sender.Text.replace(".", ",")
         sender.BackColor = Color.Tomato
         If IsNumeric(sender.Text) And Not sender.Text = "" AndAlso sender.Text >= 0 Then
             sender.BackColor = SystemColors.Window
