@@ -78,54 +78,54 @@ Module dati
         ' A relative path is resolved against the current directory, and a missing file makes Open
         ' throw.
         Using fs As System.IO.FileStream = System.IO.File.Open(path_f, IO.FileMode.Open)
-            Dim s_vers(3), s_dim(3), nome_a(34), tipo_a(1), s_val_n(3) As Byte
+        Dim s_vers(3), s_dim(3), nome_a(34), tipo_a(1), s_val_n(3) As Byte
 
-            Dim u As New System.Text.UTF8Encoding
-            Dim e As Integer = 0
+        Dim u As New System.Text.UTF8Encoding
+        Dim e As Integer = 0
 
-            ' e is the offset into the buffer, not the file; every Read continues from where the
-            ' stream stopped.
-            fs.Read(s_vers, e, 4)
-            nut_dati.versione = BitConverter.ToSingle(s_vers, 0)
+        ' e is the offset into the buffer, not the file; every Read continues from where the
+        ' stream stopped.
+        fs.Read(s_vers, e, 4)
+        nut_dati.versione = BitConverter.ToSingle(s_vers, 0)
+        fs.Read(s_dim, e, 4)
+        ' Only the first two of the four bytes are read, so the count cannot exceed 32767.
+        nut_dati.dimensione = BitConverter.ToInt16(s_dim, 0)
+
+        ' Clearing first lets the file be loaded again; otherwise adding the "A" key a second time
+        ' would throw.
+        Call svuota_alimenti()
+        HT_alimenti.Add("A", HT_A)
+        HT_alimenti.Add("V", HT_V)
+        HT_alimenti.Add("C", HT_C)
+        HT_alimenti.Add("F", HT_F)
+        HT_alimenti.Add("S", HT_S)
+        HT_alimenti.Add("T", HT_T)
+        HT_alimenti.Add("I", HT_I)
+        HT_alimenti.Add("L", HT_L)
+        HT_alimenti.Add("U", HT_U)
+        HT_alimenti.Add("P", HT_P)
+        HT_alimenti.Add("H", HT_H)
+
+        ' Each record is 4 bytes id, 35 bytes name, 2 bytes type and 57 Singles of 4 bytes, so 269
+        ' bytes; with the 8 byte header, 10 foods take 8 + 2690 = 2698 bytes.
+        For nd = 0 To nut_dati.dimensione - 1
             fs.Read(s_dim, e, 4)
-            ' Only the first two of the four bytes are read, so the count cannot exceed 32767.
-            nut_dati.dimensione = BitConverter.ToInt16(s_dim, 0)
-
-            ' Clearing first lets the file be loaded again; otherwise adding the "A" key a second time
-            ' would throw.
-            Call svuota_alimenti()
-            HT_alimenti.Add("A", HT_A)
-            HT_alimenti.Add("V", HT_V)
-            HT_alimenti.Add("C", HT_C)
-            HT_alimenti.Add("F", HT_F)
-            HT_alimenti.Add("S", HT_S)
-            HT_alimenti.Add("T", HT_T)
-            HT_alimenti.Add("I", HT_I)
-            HT_alimenti.Add("L", HT_L)
-            HT_alimenti.Add("U", HT_U)
-            HT_alimenti.Add("P", HT_P)
-            HT_alimenti.Add("H", HT_H)
-
-            ' Each record is 4 bytes id, 35 bytes name, 2 bytes type and 57 Singles of 4 bytes, so 269
-            ' bytes; with the 8 byte header, 10 foods take 8 + 2690 = 2698 bytes.
-            For nd = 0 To nut_dati.dimensione - 1
-                fs.Read(s_dim, e, 4)
-                idz = BitConverter.ToInt16(s_dim, 0)
-                fs.Read(nome_a, e, 35)
-                nome_ali = RTrim(u.GetString(nome_a))
-                fs.Read(tipo_a, e, 2) 'cambiato ID da 4 a 2
-                tipo_ali = UCase(BitConverter.ToChar(tipo_a, 0))
-                val_n.Initialize()
-                For ic = 0 To 56
-                    fs.Read(s_val_n, e, 4)
-                    val_n(ic) = BitConverter.ToSingle(s_val_n, 0)
-                Next
-                ' Clone is required because val_n is reused for every record; without it all foods
-                ' would share one array holding the last record's values. A type letter outside the
-                ' eleven keys finds no table and fails, and a name repeated within one type makes Add
-                ' throw.
-                HT_alimenti.Item(tipo_ali).add(nome_ali, val_n.Clone)
-            Next nd
+            idz = BitConverter.ToInt16(s_dim, 0)
+            fs.Read(nome_a, e, 35)
+            nome_ali = RTrim(u.GetString(nome_a))
+            fs.Read(tipo_a, e, 2) 'cambiato ID da 4 a 2
+            tipo_ali = UCase(BitConverter.ToChar(tipo_a, 0))
+            val_n.Initialize()
+            For ic = 0 To 56
+                fs.Read(s_val_n, e, 4)
+                val_n(ic) = BitConverter.ToSingle(s_val_n, 0)
+            Next
+            ' Clone is required because val_n is reused for every record; without it all foods
+            ' would share one array holding the last record's values. A type letter outside the
+            ' eleven keys finds no table and fails, and a name repeated within one type makes Add
+            ' throw.
+            HT_alimenti.Item(tipo_ali).add(nome_ali, val_n.Clone)
+        Next nd
         End Using
     End Sub
 
