@@ -1,12 +1,7 @@
-using System.Windows.Forms;
 using MigraDoc.DocumentObjectModel;
 using MigraDoc.DocumentObjectModel.Tables;
 using MigraDoc.DocumentObjectModel.Shapes;
 using System.Collections;
-using System.Drawing;
-using MigraDoc.Rendering;
-using System.Management;
-using Cursor = System.Windows.Forms.Cursor;
 
 namespace BelbeRia
 {

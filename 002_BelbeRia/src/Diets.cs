@@ -1,12 +1,9 @@
 using System;
-using System.Drawing;
 using System.Collections;
 using System.Linq;
-using System.Windows;
 using MigraDoc.DocumentObjectModel;
 using MigraDoc.DocumentObjectModel.Shapes;
 using MigraDoc.DocumentObjectModel.Tables;
-using MigraDoc.DocumentObjectModel.Fields;
 using System.Collections.Generic;
 using Color = System.Drawing.Color;
 using Image = MigraDoc.DocumentObjectModel.Shapes.Image;
@@ -514,9 +511,7 @@ namespace BelbeRia
                 row1.Cells[1].AddParagraph("Totale settimanale");
                 row1.Cells[1].Format.Font.Bold = true;
                 
-                Row row = null;
-
-                StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, row, table);
+                StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, table);
                 return;
             }
 
@@ -595,9 +590,7 @@ namespace BelbeRia
                     row1.Cells[3].AddParagraph("1 giorno a settimana");
                     row1.Cells[3].Format.Font.Bold = true;
 
-                    Row row = null;
-
-                    StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, row, table);
+                    StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, table);
                     return;
                 }
                 else
@@ -640,9 +633,7 @@ namespace BelbeRia
                     row1.Cells[2].AddParagraph("4 giorni a settimana");
                     row1.Cells[2].Format.Font.Bold = true;
 
-                    Row row = null;
-
-                    StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, row, table);
+                    StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, table);
                     return;
                 }
             }
@@ -687,9 +678,7 @@ namespace BelbeRia
                     row1.Cells[2].AddParagraph("1 giorno a settimana");
                     row1.Cells[2].Format.Font.Bold = true;
 
-                    Row row = null;
-
-                    StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, row, table);
+                    StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, table);
                     return;
                 }
                 else
@@ -721,9 +710,7 @@ namespace BelbeRia
                         row1.Cells[1].AddParagraph("Totale settimanale");
                         row1.Cells[1].Format.Font.Bold = true;
 
-                        Row row = null;
-
-                        StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, row, table);
+                        StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, table);
                         return;
                     }
                     else
@@ -750,9 +737,7 @@ namespace BelbeRia
                         row1.Cells[1].AddParagraph("Totale settimanale");
                         row1.Cells[1].Format.Font.Bold = true;
 
-                        Row row = null;
-
-                        StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, row, table);
+                        StampaCelle(index, index_settimana, nomi, dieta_tab_categoria, dieta_quantita, dieta_nome, table);
                         return;
                     }
                 }
@@ -818,24 +803,24 @@ namespace BelbeRia
             column5.Format.Alignment = ParagraphAlignment.Left;
 
             // Lays out the nutrients in three pairs of columns (name, value), filled column by
-            // column. For example, with 8 values tmp_m = 3 rows: row 0 shows indices 0, 3, 6; row
+            // column. For example, with 8 values n_righe = 3 rows: row 0 shows indices 0, 3, 6; row
             // 1 shows 1, 4, 7; row 2 shows 2 and 5 and leaves the third pair empty.
-            const int _N = 3; //ROWS per riga
-            int tmp_n = valori_nut.Length;
+            const int coppie = 3; //coppie nome-valore per riga
+            int n_valori = valori_nut.Length;
             // This is a ceiling division, so a remainder adds one more row. With 0 values no rows
             // are added.
-            int tmp_m = tmp_n / _N + (tmp_n % _N > 0 ? 1 : 0);
-            for (int m = 0; m < tmp_m; m++)
+            int n_righe = n_valori / coppie + (n_valori % coppie > 0 ? 1 : 0);
+            for (int m = 0; m < n_righe; m++)
             {
 
                 Row row = table.AddRow();
 
-                for (int j = 0; j < _N; j++)
+                for (int j = 0; j < coppie; j++)
                 {
-                    int indice = j * tmp_m + m;
+                    int indice = j * n_righe + m;
                     // Skips the empty slots in the last column when the count is not a multiple of
                     // 3. intestazioni_nut must have at least as many entries as valori_nut.
-                    if (indice < tmp_n)
+                    if (indice < n_valori)
                     {
                         row.Cells[2 * j].AddParagraph(intestazioni_nut[indice]);
                         string stampa = string.Format("{0:0.##}", (valori_nut[indice] / 7d));
@@ -860,8 +845,8 @@ namespace BelbeRia
                 {"onotertf", "Note conclusive" }
             };
 
-            Paragraph paragraph_tmp = doc.LastSection.AddParagraph(nomi_titoli[nome], "title");
-            paragraph_tmp = doc.LastSection.AddParagraph();
+            doc.LastSection.AddParagraph(nomi_titoli[nome], "title");
+            Paragraph paragraph_tmp = doc.LastSection.AddParagraph();
 
             //SET
             paragraph_tmp.Format.Alignment = ParagraphAlignment.Left;
@@ -872,16 +857,16 @@ namespace BelbeRia
             // level for each piece. All three lists must be the same length.
             Tuple<List<string>, List<int>, List<int>> parsed_richtext = RichTextParser.StripRichTextFormat(ht[nome] as string);
   
-            int pt2_max = 0;
+            int livello = 0;
 
             for (int i = 0; i < parsed_richtext.Item1.Count(); i++)
             {
                 // A higher level than the previous piece opens a new bullet paragraph. A lower
                 // level goes back to a plain paragraph. An equal level keeps adding to the current
                 // paragraph.
-                if(parsed_richtext.Item3[i]>pt2_max)
+                if(parsed_richtext.Item3[i]>livello)
                 {
-                    pt2_max = parsed_richtext.Item3[i];
+                    livello = parsed_richtext.Item3[i];
 
                     paragraph_tmp = doc.LastSection.AddParagraph();
                     if (nome.Contains("onotertf"))
@@ -892,9 +877,9 @@ namespace BelbeRia
                     paragraph_tmp.AddCharacter(SymbolName.Bullet);
                     paragraph_tmp.AddTab();
                 }
-                else if (parsed_richtext.Item3[i] < pt2_max)
+                else if (parsed_richtext.Item3[i] < livello)
                 {
-                    pt2_max = parsed_richtext.Item3[i];
+                    livello = parsed_richtext.Item3[i];
 
                     paragraph_tmp = doc.LastSection.AddParagraph();
                     if (nome.Contains("onotertf"))
@@ -985,15 +970,14 @@ namespace BelbeRia
         /// <summary>
         /// Adds one row per category listed in index. Each column after the first sums the valid
         /// quantities of that category over the days in its group, and shows "—" when the sum is 0.
-        /// The incoming row argument is replaced on the first pass.
         /// </summary>
-        static void StampaCelle(int[] index, int[][] index_settimana, string[] nomi, int[,] dieta_tab_categoria, float[,] dieta_quantita, string[,] dieta_nome, Row row, Table table)
+        static void StampaCelle(int[] index, int[][] index_settimana, string[] nomi, int[,] dieta_tab_categoria, float[,] dieta_quantita, string[,] dieta_nome, Table table)
         {
 
             //print table for each of the categories
             for (int i = 0; i < index.Length; i++)
             {
-                row = table.AddRow();
+                Row row = table.AddRow();
                 row.Cells[0].AddParagraph(nomi[index[i]]);
                 row.Cells[0].Format.Font.Bold = true;
 
