@@ -24,7 +24,7 @@ namespace BelbeRia.Tests
 \pard perch\'e8 sano\par
 }";
 
-        // The table as work.4 Prepara_HT_stampa, work.7 BT_save_print_Click and ExportForm fill it.
+        // The table as work.Archivio Prepara_HT_stampa, work.SalvataggioDieta BT_save_print_Click and ExportForm fill it.
         static Hashtable Ht(int versione, string pdfpath)
         {
             var nomi = new string[7, 11];
