@@ -65,7 +65,7 @@ Partial Public Class work
                    indirizzo_c +
                    "\par\par " +
                    "Animale: " +
-                   Riassumi_cane() + "}"
+                   Riassumi_animale() + "}"
         Else
             Return ""
         End If
@@ -73,7 +73,7 @@ Partial Public Class work
     ''' <summary>
     ''' animale_id_select must refer to a loaded animal, because the lookup result is read directly.
     ''' </summary>
-    Public Function Riassumi_cane()
+    Public Function Riassumi_animale()
         Dim nome_a As String = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).nome_ani
         Dim razza_a As String = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).razza_ani
         Dim specie_a As String = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).specie_ani

@@ -1,11 +1,10 @@
-Imports Newtonsoft.Json
 Imports System.Drawing.Color
 
 Partial Public Class work
   Inherits System.Windows.Forms.Form
 
   Public Structure dieta_opz_str
-    Dim s_a As String 'sesso_ani
+    Dim s_a As String 'specie_ani
     Dim p100_a As Single 'perc_a
     Dim p100_c As Single 'perc_c
     Dim p100_v As Single 'perc_v
@@ -21,11 +20,11 @@ Partial Public Class work
   End Structure
   ''' <summary>
   ''' Checks client and current-animal fields and counts problems in incompleti_ins and errori_ins,
-  ''' which are reset at the start of each call and stay readable afterwards. With ss False it only
-  ''' repaints borders and always returns True. With ss True it returns False and shows a message
-  ''' when either counter is above zero.
+  ''' which are reset at the start of each call and stay readable afterwards. With mostra_messaggi
+  ''' False it only repaints borders and always returns True. With mostra_messaggi True it returns
+  ''' False and shows a message when either counter is above zero.
   ''' </summary>
-  Function controllo_dati_ins(ss As Boolean) As Boolean
+  Function controllo_dati_ins(mostra_messaggi As Boolean) As Boolean
     Dim controllo_dati As New utility_controllo
     Dim i As Integer
     incompleti_ins = 0 : errori_ins = 0
@@ -199,7 +198,7 @@ Partial Public Class work
 
       End If
     Next
-    If ss = True Then
+    If mostra_messaggi = True Then
       ' Errors are tested before missing data, so when both occur the user only sees the "wrong
       ' values" message. An invalid value also counts as incomplete in several branches, so this
       ' order decides which message wins.

@@ -1,8 +1,6 @@
 Partial Public Class work
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Bounds are upper indices: four strings here, six pum entries below, each Nothing until set.
     ''' </summary>

@@ -5,18 +5,18 @@ Partial Public Class work
         Dim escludi_calcolo As Integer = 0
         Dim rer_m As Single
         Dim peso As Single
-        Dim eta As Single
+        Dim peso_medio As Single
         ' This local hides the public field dieta, so the field is not changed here. It holds a
         ' percentage of body weight per day.
         Dim dieta As Single = 0
         ' animale_id_select must be an existing id_ani. FindByid_ani returns Nothing otherwise,
         ' and reading the property then throws.
         peso = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).peso_ani
-        eta = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).peso_medio_a
+        peso_medio = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).peso_medio_a
         ' A zero peso or peso_medio_a counts as missing and later cancels the automatic result.
         ' The multipliers are still worked out first.
         If peso = 0 Then escludi_calcolo += 1
-        If eta = 0 Then escludi_calcolo += 1
+        If peso_medio = 0 Then escludi_calcolo += 1
         If Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).specie_ani = "Cane" Then
             ' A 10 kg dog gives 31.1 * 10 + 70 = 381.
             opz_dieta.RER_basale = 31.1 * peso + 70
@@ -85,13 +85,13 @@ Partial Public Class work
             opz_dieta.RER_mantenimento = opz_dieta.RER_basale * rer_m
             ' Steps on peso_medio_a: up to 3 adds 5, up to 5 adds 4, up to 25 adds 3, and above 25
             ' adds 2. Weaning has already added 3, so a weaning dog with 2 gets 8.
-            If eta <= 3 Then
+            If peso_medio <= 3 Then
                 dieta += 5
-            ElseIf eta <= 5 Then
+            ElseIf peso_medio <= 5 Then
                 dieta += 4
-            ElseIf eta <= 25 Then
+            ElseIf peso_medio <= 25 Then
                 dieta += 3
-            ElseIf eta > 25 Then
+            ElseIf peso_medio > 25 Then
                 dieta += 2
             Else
                 escludi_calcolo += 1

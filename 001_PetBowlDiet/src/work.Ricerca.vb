@@ -1,9 +1,6 @@
 Partial Public Class work
     Inherits System.Windows.Forms.Form
 
-    'viste utilizzate nelle DataGridView
-
-
     'funzione per l'identificazione dell'animale selezionato nella tabella
 
     Private Sub DG_Animali_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG_Animali.CellClick
@@ -21,7 +18,7 @@ Partial Public Class work
         Dim anteprima As String
         anteprima = "{\rtf1\ansi\pard Animale selezionato: \par\par Nome: "
 
-        anteprima &= Riassumi_cane() + "}"
+        anteprima &= Riassumi_animale() + "}"
         RichText_riassunto_animale.Rtf = anteprima
     End Sub
 
@@ -261,7 +258,7 @@ Partial Public Class work
             MessageBox.Show("Questa funzionalità non è attiva nella versione Demo di Pet Bowl Diet." & vbCrLf & "E' necessario acquistare Pet Bowl Diet per sbloccare tutte le funzionalità del software." & vbCrLf & "Per maggiori informazioni si prega di visitare il sito www.software-veterinario.example", "Pet Bowl Diet - Demo", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             Dim nome As String
-            nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).nome_ani.ToString
+            nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).nome_ani
             Dim domanda As String
             domanda = "Verranno cancellati dall'archivio tutti i dati (i dati dell'animale e le sue diete collegate) riguardanti -> " & nome & "." & Environment.NewLine & "Procedere comunque?"
             Dim titolo As String
@@ -287,7 +284,7 @@ Partial Public Class work
             MessageBox.Show("Questa funzionalità non è attiva nella versione Demo di Pet Bowl Diet." & vbCrLf & "E' necessario acquistare Pet Bowl Diet per sbloccare tutte le funzionalità del software." & vbCrLf & "Per maggiori informazioni si prega di visitare il sito www.software-veterinario.example", "Pet Bowl Diet - Demo", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             Dim nome As String
-            nome = Db_alimentazione_defDataSet.tab_clienti.FindByid_cli(cliente_id_editor).nome_cli.ToString
+            nome = Db_alimentazione_defDataSet.tab_clienti.FindByid_cli(cliente_id_editor).nome_cli
             Dim domanda As String
             domanda = "Verranno cancellati dall'archivio tutti i dati (i dati del cliente, tutti i suoi animali e le diete ad essi collegate) riguardanti -> " & nome & "." & Environment.NewLine & "Procedere comunque?"
             Dim titolo As String
@@ -318,7 +315,7 @@ Partial Public Class work
             ' clicked again before it can be deleted.
             If dieta_id_editor > 0 Then
                 Dim nome As String
-                nome = Db_alimentazione_defDataSet.tab_diete.FindByid_die(dieta_id_editor).nome_die.ToString
+                nome = Db_alimentazione_defDataSet.tab_diete.FindByid_die(dieta_id_editor).nome_die
                 Dim domanda As String
                 domanda = "Verranno cancellati dall'archivio tutti i dati riguardanti la dieta -> " & nome & "." & Environment.NewLine & "Procedere comunque?"
                 Dim titolo As String
@@ -463,7 +460,7 @@ Partial Public Class work
             Dim anteprima As String
             anteprima = "{\rtf1\ansi\pard Animale selezionato: \par\par Nome: "
 
-            anteprima &= Riassumi_cane() + "}"
+            anteprima &= Riassumi_animale() + "}"
             RichText_riassunto_animale.Rtf = anteprima
         End If
     End Sub

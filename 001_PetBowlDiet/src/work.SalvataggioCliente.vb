@@ -204,9 +204,9 @@ Partial Public Class work
         End If
     End Sub
     Sub rimuovi_tab_animale(n As Integer)
-        Dim test_id As Boolean
-        Dim test As String
-        Dim rims As String
+        Dim animale_in_db As Boolean
+        Dim domanda As String
+        Dim titolo As String
         Dim j As Integer
 
         ' A client must always keep at least one pet.
@@ -226,27 +226,27 @@ Partial Public Class work
             If tab_dati_temp_animali(n).Item("id_ani") >= 0 Then
 
                 'scrittura condizionale dei dati da visualizzare
-                test = "Verranno cancellati dall'archivo tutti i dati (i dati dell'animale e le sue diete collegate) riguardanti -> " & tab_dati_temp_animali(n).Item("nome_ani") & "." & Environment.NewLine & "Procedere comunque?"
-                rims = "Attenzione - Cancellazione dati"
+                domanda = "Verranno cancellati dall'archivo tutti i dati (i dati dell'animale e le sue diete collegate) riguardanti -> " & tab_dati_temp_animali(n).Item("nome_ani") & "." & Environment.NewLine & "Procedere comunque?"
+                titolo = "Attenzione - Cancellazione dati"
 
-                test_id = True
+                animale_in_db = True
 
             Else
 
                 'scrittura condizionale dei dati da visualizzare
-                test = "Verranno cancellati dall'archivio tutti i dati inseriti e non salvati riguardanti -> " & tab_dati_temp_animali(n).Item("nome_ani") & "." & Environment.NewLine & "Procedere comunque?"
-                rims = "Attenzione - Cancellazione dati"
+                domanda = "Verranno cancellati dall'archivio tutti i dati inseriti e non salvati riguardanti -> " & tab_dati_temp_animali(n).Item("nome_ani") & "." & Environment.NewLine & "Procedere comunque?"
+                titolo = "Attenzione - Cancellazione dati"
 
-                test_id = False
+                animale_in_db = False
 
             End If
 
             ' No is the default button, so pressing Enter does not delete.
-            If MessageBox.Show(test, rims, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+            If MessageBox.Show(domanda, titolo, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
 
                 ' A pet already in the database is deleted together with its diets and written at
                 ' once, not on the next save. A pet not yet saved lives only in the temp rows.
-                If test_id = True Then
+                If animale_in_db = True Then
 
                     'caso in cui il tabpage animale è per un animale persistente nel database
 
@@ -291,15 +291,15 @@ Partial Public Class work
                 ' 3 becomes -102 at index 2. Button names move down one slot too, and the last
                 ' button is removed below. Saved rows keep their database id.
                 If tab_dati_temp_animali(j).Item("id_ani") < 0 Then tab_dati_temp_animali(j).Item("id_ani") = tab_dati_temp_animali(j).Item("id_ani") + 1
-                '''trasferisce il nome animale dal pulsante animale successivo a quello corrente
+                'trasferisce il nome animale dal pulsante animale successivo a quello corrente
                 pum(j).nome = pum(j + 1).nome
-                '''trasferisce il testo da visualizzare sul pulsante animale successivo a quello corrente
+                'trasferisce il testo da visualizzare sul pulsante animale successivo a quello corrente
                 pum(j).Text = pum(j + 1).Text
             Next
 
             'creazione una nuova row vuota nella datatemp
             dati_temp_animali = tab_dati_temp_animali.NewRow
-            '''aggiunta della riga vuota nel data temp
+            'aggiunta della riga vuota nel data temp
             tab_dati_temp_animali.Rows.Add(dati_temp_animali)
 
             'rimozione del tabpage animale indicato dal datatemp

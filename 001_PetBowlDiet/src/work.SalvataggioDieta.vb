@@ -251,35 +251,35 @@ Partial Public Class work
         ' Each lookup is guarded on its own, so a missing client or animal row, or a field that
         ' can't be read, leaves only that entry empty.
         Try
-            a_nome = Db_alimentazione_defDataSet.tab_clienti.FindByid_cli(cliente_id_editor).nome_cli.ToString()
+            a_nome = Db_alimentazione_defDataSet.tab_clienti.FindByid_cli(cliente_id_editor).nome_cli
         Catch ex As Exception
         End Try
         ht("anome") = a_nome
         a_nome = String.Empty
         Try
-            a_nome = Db_alimentazione_defDataSet.tab_clienti.FindByid_cli(cliente_id_editor).cognome_cli.ToString()
+            a_nome = Db_alimentazione_defDataSet.tab_clienti.FindByid_cli(cliente_id_editor).cognome_cli
         Catch ex As Exception
         End Try
         ht("acognome") = a_nome
         'Animale
         a_nome = String.Empty
         Try
-            a_nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).nome_ani.ToString()
+            a_nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).nome_ani
         Catch ex As Exception
         End Try
         ht("apetname") = a_nome
         a_nome = String.Empty
         Try
-            a_nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).specie_ani.ToString()
-            Dim a_nome1 As String = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).razza_ani.ToString()
+            a_nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).specie_ani
+            Dim a_razza As String = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).razza_ani
             ' The breed is appended after " - " only when it is not empty.
-            If a_nome1.Length > 0 Then a_nome = a_nome & " - " & a_nome1
+            If a_razza.Length > 0 Then a_nome = a_nome & " - " & a_razza
         Catch ex As Exception
         End Try
         ht("arazza") = a_nome
         a_nome = String.Empty
         Try
-            a_nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).ster_ani.ToString()
+            a_nome = Db_alimentazione_defDataSet.tab_animali.FindByid_ani(animale_id_select).ster_ani
         Catch ex As Exception
         End Try
         ht("afisio") = a_nome

@@ -1,8 +1,3 @@
-Imports BelbeRia
-Imports System.Math
-Imports PetBowlDiet.Window_PBD
-Imports PetBowlDiet.Simboli
-
 Partial Public Class work
     Inherits System.Windows.Forms.Form
 
@@ -25,14 +20,14 @@ Partial Public Class work
         Crea_dati_animali_temp()
     End Sub
 
-    Private Sub Ww_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Work_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A stato above 21 or any counted change asks before closing. Button2 makes No the
         ' default, so pressing Enter keeps the window open.
         If stato > 21 Or numero_variazioni > 0 Or modifiche_ins > 0 Then
-            Dim x As String = "La finestra attuale verrà chiusa causando la perdita dei dati non salvati." & Environment.NewLine & "Procedere comunque?"
-            Dim y As String = "Attenzione - Chiusura finestra"
-            Dim MsgA As DialogResult = MessageBox.Show(x, y, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-            If MsgA = System.Windows.Forms.DialogResult.No Then
+            Dim messaggio As String = "La finestra attuale verrà chiusa causando la perdita dei dati non salvati." & Environment.NewLine & "Procedere comunque?"
+            Dim titolo As String = "Attenzione - Chiusura finestra"
+            Dim risposta As DialogResult = MessageBox.Show(messaggio, titolo, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+            If risposta = System.Windows.Forms.DialogResult.No Then
                 e.Cancel = True
             End If
         Else
@@ -304,7 +299,7 @@ Partial Public Class work
         ' Cancella_form_animale sets modifiche_ins to 0, and filling the controls below may change
         ' it. Keeping the count here and restoring it at the end means loading an animal neither
         ' hides nor creates pending changes.
-        Dim temp As Integer = modifiche_ins
+        Dim modifiche_salvate As Integer = modifiche_ins
         pum(puntatore_animale).BackColor = System.Drawing.Color.ForestGreen
         BT_salva_cl_e_dieta.Text = "salva e procedi con la dieta per " & row.nome_ani
         Cancella_form_animale()
@@ -355,7 +350,7 @@ Partial Public Class work
         dati.String_to_ckbox(CK_a_d12, row.a_d_12_ani, a_d12_tbx)
         a_d_old_tbx.Text = row.a_d_old_ani
         note_ani = row.Note_ani
-        modifiche_ins = temp
+        modifiche_ins = modifiche_salvate
     End Sub
 
 End Class

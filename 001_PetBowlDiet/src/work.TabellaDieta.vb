@@ -1,11 +1,5 @@
-Imports System.Data.SqlClient
-Imports System.Reflection.Emit
-Imports System.Web
-
 Partial Public Class work
     Inherits System.Windows.Forms.Form
-
-    'variabili generali x lavorare su tutte le query e cambiare i menu
 
     ''' <summary>
     ''' Builds the RTF anamnesis of the animal whose id is animale_id_select; that id must exist in
@@ -174,14 +168,14 @@ Partial Public Class work
     ''' so non-numeric text is never converted.
     ''' </summary>
     Private Function TX_generic_LostFocus(sender As Object)
-        Dim temp As Boolean = False
+        Dim valido As Boolean = False
         sender.Text = sender.Text.replace(".", ",")
         sender.BackColor = Color.Tomato
         If IsNumeric(sender.Text) And Not sender.Text = "" AndAlso sender.Text >= 0 Then
             sender.BackColor = SystemColors.Window
-            temp = True
+            valido = True
         End If
-        Return temp
+        Return valido
     End Function
 
     Private Sub Popola_nuova_dieta()
@@ -415,9 +409,9 @@ Partial Public Class work
                     index_t_dieta = 4
                 End If
         End Select
-        Dim d As Object
-        Dim index_p As Object
-        Dim struttura_valida As Object
+        Dim d As Integer
+        Dim index_p As Integer
+        Dim struttura_valida As Integer
         For d = 0 To 6
             For index_p = 0 To 10
                 ' The base is the same for every row; only the overlays differ per row d.
@@ -465,9 +459,9 @@ Partial Public Class work
         Dim row As DataRow
         Dim i, j As Integer
         Dim row_alimento As DataRow
-        Dim index_p As Integer
+        Dim categoria As Integer
         Dim index_alim As Integer
-        Dim struttura_valida As Integer
+        Dim index_tipo_alimento As Integer
 
         Dim found As Boolean
         Dim alimento_invalido As String = ""
@@ -515,44 +509,44 @@ Partial Public Class work
                 If dati.formazione_tab(giorno, i) < 0 Then Continue For
                 'verifico la struttura formazione per vedere se non ci sono incongruenze con la vecchia Dieta
                 If dati.formazione_tab(giorno, i) >= 100 Then
-                    struttura_valida = dati.formazione_tab(giorno, i) - 100
+                    index_tipo_alimento = dati.formazione_tab(giorno, i) - 100
                     'se la quantita è 0 libera la casella
-                    If Not dati.dieta_tab_iSpecial(giorno, struttura_valida) Then
+                    If Not dati.dieta_tab_iSpecial(giorno, index_tipo_alimento) Then
                         'quindi aveva un elemente non speciale e lo voglio speciale
                         'resetto le quanitia sbagliate
-                        If dati.dieta_tab_quantita(giorno, struttura_valida) = 0 Then
-                            dati.dieta_tab_categoria(giorno, struttura_valida) = -1
-                            dati.dieta_tab_iSpecial(giorno, struttura_valida) = True
-                            dati.dieta_tab_nomi(giorno, struttura_valida) = ""
+                        If dati.dieta_tab_quantita(giorno, index_tipo_alimento) = 0 Then
+                            dati.dieta_tab_categoria(giorno, index_tipo_alimento) = -1
+                            dati.dieta_tab_iSpecial(giorno, index_tipo_alimento) = True
+                            dati.dieta_tab_nomi(giorno, index_tipo_alimento) = ""
                         Else
                             ' potrebbe diventare speciale...aspetto
-                            dati.dieta_tab_iSpecial(giorno, struttura_valida) = True
+                            dati.dieta_tab_iSpecial(giorno, index_tipo_alimento) = True
                         End If
                     End If
                 ElseIf dati.formazione_tab(giorno, i) < 100 And dati.formazione_tab(giorno, i) >= 0 Then
-                    struttura_valida = dati.formazione_tab(giorno, i)
+                    index_tipo_alimento = dati.formazione_tab(giorno, i)
                     ' A slot now regular but loaded as special is cleared completely.
-                    If dati.dieta_tab_iSpecial(giorno, struttura_valida) Then
+                    If dati.dieta_tab_iSpecial(giorno, index_tipo_alimento) Then
                         'aveva una riga con elemento incompatibile
-                        dati.dieta_tab_iSpecial(giorno, struttura_valida) = False
-                        dati.dieta_tab_categoria(giorno, struttura_valida) = -1
-                        dati.dieta_tab_quantita(giorno, struttura_valida) = 0
-                        dati.dieta_tab_nomi(giorno, struttura_valida) = ""
+                        dati.dieta_tab_iSpecial(giorno, index_tipo_alimento) = False
+                        dati.dieta_tab_categoria(giorno, index_tipo_alimento) = -1
+                        dati.dieta_tab_quantita(giorno, index_tipo_alimento) = 0
+                        dati.dieta_tab_nomi(giorno, index_tipo_alimento) = ""
                     End If
                 End If
-                temp_cat(struttura_valida) = True
+                temp_cat(index_tipo_alimento) = True
                 'se in questa cella_cat c'è un elemento di "normal"  controllo che ci sia su tutto il giorno
-                If dati.dieta_tab_nomi(giorno, struttura_valida) <> "" And dati.dieta_tab_categoria(giorno, struttura_valida) >= 0 Then
-                    index_p = dati.dieta_tab_categoria(giorno, struttura_valida)
-                    If Alimento_esiste(dati.dieta_tab_nomi(giorno, struttura_valida), index_p) = False Then
+                If dati.dieta_tab_nomi(giorno, index_tipo_alimento) <> "" And dati.dieta_tab_categoria(giorno, index_tipo_alimento) >= 0 Then
+                    categoria = dati.dieta_tab_categoria(giorno, index_tipo_alimento)
+                    If Alimento_esiste(dati.dieta_tab_nomi(giorno, index_tipo_alimento), categoria) = False Then
                         'o la cancello o la sostituisco: prioritario avvisare che qualcosa non c'è piu
-                        alimento_invalido = dati.dieta_tab_nomi(giorno, struttura_valida)
+                        alimento_invalido = dati.dieta_tab_nomi(giorno, index_tipo_alimento)
                         ' The missing food is cleared from this row and all later rows in the same
                         ' category, so its message appears once per food rather than once per row.
                         For j = giorno To 6
 
                             For index_alim = 0 To 10
-                                If (dati.dieta_tab_nomi(j, index_alim) = alimento_invalido) And (dati.dieta_tab_categoria(j, index_alim) = index_p) Then
+                                If (dati.dieta_tab_nomi(j, index_alim) = alimento_invalido) And (dati.dieta_tab_categoria(j, index_alim) = categoria) Then
                                     dati.dieta_tab_nomi(j, index_alim) = ""
                                 End If
                             Next
@@ -581,8 +575,7 @@ Partial Public Class work
     ''' </summary>
     Private Function Alimento_esiste(nome As String, cat As Integer) As Boolean
         Dim trovato As Boolean
-        Dim t_a As String = indice_t_a(cat)
-        trovato = dati.HT_alimenti(t_a).ContainsKey(nome)
+        trovato = dati.HT_alimenti(indice_t_a(cat)).ContainsKey(nome)
         If trovato = True Or nome = "" Then
             Return True
         Else

@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Data.SqlClient
-Imports Newtonsoft.Json
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class work
     Inherits System.Windows.Forms.Form
