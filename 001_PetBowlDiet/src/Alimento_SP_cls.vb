@@ -363,8 +363,7 @@ Public Class Alimento_SP_cls : Inherits Panel
             ' Marking Enter as handled keeps the key from reaching the control. Focus moves to the
             ' next tab stop of the grandparent, so the panel must sit two levels deep.
             e.Handled = True
-            Dim tmp As Control = CType(sender, Control)
-            Me.Parent.Parent.SelectNextControl(tmp, True, True, True, True)
+            Me.Parent.Parent.SelectNextControl(CType(sender, Control), True, True, True, True)
         End If
     End Sub
 

@@ -1,5 +1,4 @@
 Option Explicit On
-Imports System.Web
 Public Class Alimento_cls
     Inherits System.Windows.Forms.Panel
     Public titolo, tipo_a As String
@@ -37,7 +36,6 @@ Public Class Alimento_cls
     Public Sub Nuovo_alimento(ByVal x As Integer, ByVal y As Integer)
 
         Dim nome_a As New Label
-        Dim unita_a As New Label
         Me.Size = New System.Drawing.Size(176, 41)
         Me.Location = New System.Drawing.Point(x, y)
 
@@ -65,7 +63,7 @@ Public Class Alimento_cls
         dati.dieta_tab_iSpecial(gg, n_alimento) = False
 
         ' A stored nonzero weight locks the box, and protezione lets Peso_edit unlock it later.
-        If peso_v <> -0 Then
+        If peso_v <> 0 Then
             peso.Enabled = False
             protezione = True
         End If

@@ -58,7 +58,7 @@ Module dati
     '--------------------------------------------------
     Public Sub Main()
 
-        'Timer di cottura, default minuti
+        'Peso di un cucchiaino, in grammi
         p_cuc = 15
 
         'Identificativo di questa macchina (32 caratteri) per la registrazione

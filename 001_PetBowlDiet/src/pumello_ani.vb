@@ -23,11 +23,9 @@ Public Class Pumello_ani
         'ATTENZIONE: non salva all'interno del database, lo fa solo dentro la variabile
         'PER SALVARE TUTTI I DATI ALL ANIMALE ORA SELEZIONATO PREMERE DOPO SALVA ANIMALE SU LISTA
         'Salvataggio animale precedente in memorioa
-        Dim riga As db_alimentazione_defDataSet.tab_animaliRow
         ' The form's current contents are written to the row of the previously selected animal
         ' before the form is refilled. Reversing these steps would lose the unsaved edits.
-        riga = My.Forms.work.tab_dati_temp_animali(My.Forms.work.puntatore_animale)
-        My.Forms.work.Salva_form_animale_singolo(riga)
+        My.Forms.work.Salva_form_animale_singolo(My.Forms.work.tab_dati_temp_animali(My.Forms.work.puntatore_animale))
 
         'Modifico il puntatore per fargli vedere il nuovo animale selezionato
         My.Forms.work.Compila_form_animale_singolo_n(num)
@@ -38,17 +36,17 @@ Public Class Pumello_ani
     Public Sub Add_menu()
         pumello_menu = New ContextMenuStrip()
 
-        '2) Costruisce oggetti menu
+        'Costruisce oggetti menu
         elimina = New ToolStripMenuItem("Cancella animale")
         duplica = New ToolStripMenuItem("Duplica animale")
 
         pumello_menu.ShowImageMargin = False
 
-        '3) Aggiunge le voci del menu al menu
+        'Aggiunge le voci del menu al menu
         pumello_menu.Items.Add(elimina)
         pumello_menu.Items.Add(duplica)
         Me.ContextMenuStrip = pumello_menu
-        '4) Dichiara la maniglia dell'evento per le voci del menu
+        'Dichiara la maniglia dell'evento per le voci del menu
         AddHandler pumello_menu.ItemClicked, AddressOf Menu_cliccato
 
     End Sub
