@@ -1,5 +1,4 @@
 Imports System.IO
-Imports PetBowlDiet.EditForm
 Public Class ExportForm
 
     Private Sub ExportForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -285,7 +284,7 @@ Public Class ExportForm
                 If (myStream IsNot Nothing) Then
                     ' The box shows the new path before loading. If LoadFile throws, the stored
                     ' path and RTF keep their old values while the box shows the new path.
-                    TxBInfoGen.Text = OpenFileDialog1.FileName.ToString
+                    TxBInfoGen.Text = OpenFileDialog1.FileName
                     EditForm.RichTextBox1.LoadFile(TxBInfoGen.Text)
                     TxBInfoGen.BackColor = SystemColors.Window
                     My.Settings.oinfogenrtf = EditForm.RichTextBox1.Rtf
@@ -360,7 +359,7 @@ Public Class ExportForm
             Try
                 myStream = OpenFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
-                    TxBInfoNut.Text = OpenFileDialog1.FileName.ToString
+                    TxBInfoNut.Text = OpenFileDialog1.FileName
                     TxBInfoNut.BackColor = SystemColors.Window
 
                     EditForm.RichTextBox1.LoadFile(TxBInfoNut.Text)
@@ -429,7 +428,7 @@ Public Class ExportForm
             Try
                 myStream = OpenFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
-                    TxBNote.Text = OpenFileDialog1.FileName.ToString
+                    TxBNote.Text = OpenFileDialog1.FileName
                     TxBNote.BackColor = SystemColors.Window
 
                     EditForm.RichTextBox1.LoadFile(TxBNote.Text)

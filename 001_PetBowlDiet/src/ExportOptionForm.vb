@@ -20,7 +20,7 @@ Public Class ExportOptionForm
         End If
         ChBDate.Checked = My.Settings.bdate
         ' This raises ChBSign_CheckedChanged only when the value is True, since the box starts
-        ' unchecked. That handler enables the radio buttons before 565-566 choose the type.
+        ' unchecked. That handler enables the radio buttons before the two lines below choose the type.
         ChBSign.Checked = My.Settings.bsign
         ' Setting each radio button raises its CheckedChanged, which enables the matching text or
         ' path input and writes bsigntype back.
@@ -50,7 +50,7 @@ Public Class ExportOptionForm
                 ChBProporzioni.Enabled = True
                 TxBLogoW.Text = My.Settings.plogow.ToString
                 TxBLogoH.Text = My.Settings.plogoh.ToString
-                ' This must stay after 580. Setting the box raises ChBProporzioni_CheckedChanged,
+                ' This must stay after TxBLogoH.Enabled = True. Setting the box raises ChBProporzioni_CheckedChanged,
                 ' which disables the height box again when proportions are kept.
                 ChBProporzioni.Checked = My.Settings.plogop
             Else
@@ -63,8 +63,7 @@ Public Class ExportOptionForm
             ' The array order must match the CmBAlign items (left, centre, right) and the array in
             ' CmBAlign_SelectedIndexChanged. An unknown stored value gives -1, which leaves
             ' nothing selected.
-            Dim allinea_result As Integer = Array.IndexOf(allinea, My.Settings.palign)
-            CmBAlign.SelectedIndex = allinea_result
+            CmBAlign.SelectedIndex = Array.IndexOf(allinea, My.Settings.palign)
             'Colore sfondo titoli
             CmBColor1.DrawMode = DrawMode.OwnerDrawFixed
             ' Reflection over Color returns its Shared named colours plus instance properties such
@@ -81,10 +80,10 @@ Public Class ExportOptionForm
             If My.Settings.pcolor1 <> "" Then
                 ' Selecting the item raises CmBColor1_SelectedIndexChanged, which stores the name
                 ' and shows the swatch.
-                CmBColor1.SelectedItem = My.Settings.pcolor1.ToString
-                Dim ColorName As Color = Color.FromName(My.Settings.pcolor1.ToString)
+                CmBColor1.SelectedItem = My.Settings.pcolor1
+                Dim colore As Color = Color.FromName(My.Settings.pcolor1)
                 If TxBColor1.Visible = False Then TxBColor1.Visible = True
-                TxBColor1.BackColor = ColorName
+                TxBColor1.BackColor = colore
             End If
             'Colore testo intestazioni tabelle
             CmBColor3.DrawMode = DrawMode.OwnerDrawFixed
@@ -97,10 +96,10 @@ Public Class ExportOptionForm
             ' The numbering does not follow screen order: pcolor3 is the table header text colour
             ' and pcolor2 is its background.
             If My.Settings.pcolor3 <> "" Then
-                CmBColor3.SelectedItem = My.Settings.pcolor3.ToString
-                Dim ColorName As Color = Color.FromName(My.Settings.pcolor3.ToString)
+                CmBColor3.SelectedItem = My.Settings.pcolor3
+                Dim colore As Color = Color.FromName(My.Settings.pcolor3)
                 If TxBColor3.Visible = False Then TxBColor3.Visible = True
-                TxBColor3.BackColor = ColorName
+                TxBColor3.BackColor = colore
             End If
             'Colore di sfondo intestazioni tabelle
             CmBColor2.DrawMode = DrawMode.OwnerDrawFixed
@@ -111,10 +110,10 @@ Public Class ExportOptionForm
                 End If
             Next
             If My.Settings.pcolor2 <> "" Then
-                CmBColor2.SelectedItem = My.Settings.pcolor2.ToString
-                Dim ColorName As Color = Color.FromName(My.Settings.pcolor2.ToString)
+                CmBColor2.SelectedItem = My.Settings.pcolor2
+                Dim colore As Color = Color.FromName(My.Settings.pcolor2)
                 If TxBColor2.Visible = False Then TxBColor2.Visible = True
-                TxBColor2.BackColor = ColorName
+                TxBColor2.BackColor = colore
             End If
         Else
             PanelPRO.Visible = False
@@ -209,7 +208,7 @@ Public Class ExportOptionForm
                 ' stream either way.
                 myStream = OpenFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
-                    Dim filepath_logo As String = OpenFileDialog1.FileName.ToString
+                    Dim filepath_logo As String = OpenFileDialog1.FileName
                     ' This also raises TxBLogo_TextChanged, which stores the path and loads the
                     ' preview before the lines below do the same.
                     TxBLogo.Text = filepath_logo
@@ -348,7 +347,7 @@ Public Class ExportOptionForm
             Try
                 myStream = OpenFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
-                    Dim filepath_sign As String = OpenFileDialog1.FileName.ToString
+                    Dim filepath_sign As String = OpenFileDialog1.FileName
                     ' This raises TxBSignPath_TextChanged, which saves the new path to settings.
                     TxBSignPath.Text = filepath_sign
                     TxBSignPath.BackColor = SystemColors.Window
@@ -408,34 +407,33 @@ Public Class ExportOptionForm
         Dim allinea As String() = {"L", "C", "R"}
         ' SelectedIndex 0, 1 and 2 map to "L", "C" and "R". The array must match the items and the
         ' array in the Load handler.
-        Dim newAllinea As String = allinea(CmBAlign.SelectedIndex)
-        My.Settings.palign = newAllinea
+        My.Settings.palign = allinea(CmBAlign.SelectedIndex)
         My.Settings.Save()
     End Sub
 
     Private Sub CmBColor1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmBColor1.SelectedIndexChanged
         ' Items hold the colour names as strings, so the stored Name is the same text: "SteelBlue"
         ' selected, "SteelBlue" saved.
-        Dim ColorName As Color = Color.FromName(CmBColor1.Items(CmBColor1.SelectedIndex))
-        My.Settings.pcolor1 = ColorName.Name
+        Dim colore As Color = Color.FromName(CmBColor1.Items(CmBColor1.SelectedIndex))
+        My.Settings.pcolor1 = colore.Name
         If TxBColor1.Visible = False Then TxBColor1.Visible = True
-        TxBColor1.BackColor = ColorName
+        TxBColor1.BackColor = colore
         My.Settings.Save()
     End Sub
 
     Private Sub CmBColor2_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles CmBColor2.SelectedIndexChanged
-        Dim ColorName As Color = Color.FromName(CmBColor2.Items(CmBColor2.SelectedIndex))
-        My.Settings.pcolor2 = ColorName.Name
+        Dim colore As Color = Color.FromName(CmBColor2.Items(CmBColor2.SelectedIndex))
+        My.Settings.pcolor2 = colore.Name
         If TxBColor2.Visible = False Then TxBColor2.Visible = True
-        TxBColor2.BackColor = ColorName
+        TxBColor2.BackColor = colore
         My.Settings.Save()
     End Sub
 
     Private Sub CmBColor3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmBColor3.SelectedIndexChanged
-        Dim ColorName As Color = Color.FromName(CmBColor3.Items(CmBColor3.SelectedIndex))
-        My.Settings.pcolor3 = ColorName.Name
+        Dim colore As Color = Color.FromName(CmBColor3.Items(CmBColor3.SelectedIndex))
+        My.Settings.pcolor3 = colore.Name
         If TxBColor3.Visible = False Then TxBColor3.Visible = True
-        TxBColor3.BackColor = ColorName
+        TxBColor3.BackColor = colore
         My.Settings.Save()
     End Sub
 
@@ -472,7 +470,7 @@ Public Class ExportOptionForm
     End Sub
 
     Private Sub TxBLogoW_TextChanged(sender As Object, e As EventArgs) Handles TxBLogoW.TextChanged
-        Dim input As String = TxBLogoW.Text.ToString
+        Dim input As String = TxBLogoW.Text
         ' An empty box stores nothing, so clearing it keeps the previous plogow. Non-numeric text
         ' is still stored, but marked Tomato.
         If input.Length > 0 Then
@@ -487,7 +485,7 @@ Public Class ExportOptionForm
     End Sub
 
     Private Sub TxBLogoH_TextChanged(sender As Object, e As EventArgs) Handles TxBLogoH.TextChanged
-        Dim input As String = TxBLogoH.Text.ToString
+        Dim input As String = TxBLogoH.Text
         ' This follows the same rule as TxBLogoW_TextChanged, applied to plogoh.
         If input.Length > 0 Then
             If IsNumeric(input) Then

@@ -1,5 +1,3 @@
-Imports Newtonsoft.Json
-
 Public Class RegisteredForm
     Private Sub RegisteredForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

@@ -1,5 +1,3 @@
-Imports Newtonsoft.Json
-
 Public Class RegistrationForm
     ''' <summary>
     ''' The code stays readable only while the mouse button is held down on BtnShowCode.

@@ -8,12 +8,12 @@ Partial Public Class edit_nut
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
         ' With no rows, CurrentRow would be Nothing.
         If BindingNavigator1.BindingSource.Count > 0 Then
-            Dim s As String = "Verranno cancellati dall'archivio i dati relativi all'alimento " & nut_DG.CurrentRow.Cells(2).Value & "." & vbNewLine &
+            Dim messaggio As String = "Verranno cancellati dall'archivio i dati relativi all'alimento " & nut_DG.CurrentRow.Cells(2).Value & "." & vbNewLine &
             "L'alimento non potrà più essere visualizzato nelle diete già create." & vbNewLine & "Procedere comunque?"
-            Dim t As String = "Attenzione - Cancellazione dati"
+            Dim titolo As String = "Attenzione - Cancellazione dati"
             ' No is the default button, so pressing Enter keeps the food.
-            Dim x As DialogResult = MessageBox.Show(s, t, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-            If x = DialogResult.Yes Then
+            Dim risposta As DialogResult = MessageBox.Show(messaggio, titolo, MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+            If risposta = DialogResult.Yes Then
                 BindingNavigator1.BindingSource.RemoveCurrent()
             Else
                 Exit Sub

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.VisualStyles
-
 ''' <summary>
 ''' Load treats the designer Version text as a format template; only {0} and {1} appear, so the
 ''' build number passed is never shown.

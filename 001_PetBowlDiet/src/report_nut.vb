@@ -4,7 +4,7 @@ Public Class report_nut
     ''' Row under the mouse, set by CellMouseEnter; the right-click handler uses it as the nutrient
     ''' index.
     ''' </summary>
-    Private cellX As Integer = 0
+    Private cellRow As Integer = 0
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -32,12 +32,12 @@ Public Class report_nut
         Dim conta As Integer = 0
         Dim risultato As String = ""
         ' A right-click on the column header (row -1) names no nutrient.
-        If e.Button = System.Windows.Forms.MouseButtons.Right And cellX >= 0 Then
+        If e.Button = System.Windows.Forms.MouseButtons.Right And cellRow >= 0 Then
             ' Sorts foods on nutrient column "n<row>", highest first, with ties ordered by cat.
             ' The first ten rows are listed.
-            dati.vista_tab_nut.Sort = "n" & cellX & "  DESC , cat DESC"
+            dati.vista_tab_nut.Sort = "n" & cellRow & "  DESC , cat DESC"
             nut_consigliati.Show()
-            nut_consigliati.Text = "Top10 alimenti che apportano " & library.nomi_nut(cellX) & ":"
+            nut_consigliati.Text = "Top10 alimenti che apportano " & library.nomi_nut(cellRow) & ":"
             For Each rowView As DataRowView In dati.vista_tab_nut
                 risultato = risultato & rowView("ali") & " [" & rowView("cat") & "]" & vbCrLf
                 conta = conta + 1
@@ -53,7 +53,7 @@ Public Class report_nut
         Dim i, alert As Integer
         Dim ris As Single
         Dim val As Single
-        Dim cul As String
+        Dim unita As String
         Dim info As String = ""
 
         ' Dry weight, total weight less val_n_dieta(1), which titolo2 shows as "g anidro".
@@ -84,8 +84,8 @@ Public Class report_nut
                     ris = library.minimi(work.opz_dieta.Tab_minimi, i) * val / 100 / divisore
                     ' The unit is the text after the first "(" in the header, so every header with
                     ' a minimum needs a "(".
-                    cul = Split(library.intestazioni_nut(i), "(")(1)
-                    info = "Valore minimo consigliato: " & Math.Round(ris, 2) & " (" & cul & "."
+                    unita = Split(library.intestazioni_nut(i), "(")(1)
+                    info = "Valore minimo consigliato: " & Math.Round(ris, 2) & " (" & unita & "."
                     If i = 2 Then
                         work.tt_info_nut.SetToolTip(work.TX_proteine, info) 'proteine
                         work.tt_info_nut.SetToolTip(work.Label42, info)
@@ -139,6 +139,6 @@ Public Class report_nut
         Next
     End Sub
     Private Sub tabella_nut_CellMouseEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles tabella_nut.CellMouseEnter
-        cellX = e.RowIndex
+        cellRow = e.RowIndex
     End Sub
 End Class
